@@ -1,0 +1,424 @@
+Imports System
+Imports System.IO
+Imports System.Diagnostics
+Imports System.Threading
+Imports Newtonsoft.Json
+Imports Microsoft.Win32
+Imports System.Management
+Imports Text
+
+Partial Public Class MainForm
+    Inherits Form
+
+    Private Declare Auto Function SetWindowText Lib "user32.dll" Alias "SetWindowText" (ByVal hWnd As IntPtr, ByVal lpString As String) As Boolean
+
+    Public Sub SaveDocument(ByVal as_rt As RichTextBox, ByVal sp As String)
+
+        Try
+
+            If sp = StringPool.PooledString144 Then
+                SaveFileDialog1.Filter = StringPool.PooledString765
+                SaveFileDialog1.Title = StringPool.PooledString766
+                SaveFileDialog1.FileName = Nothing
+                SaveFileDialog1.ShowDialog()
+                If Not SaveFileDialog1.FileName = StringPool.PooledString36 Then
+
+                    sp = SaveFileDialog1.FileName
+                    Dim FI As New FileInfo(sp)
+                    If FI.Extension = StringPool.PooledString767 Then
+
+                        as_rt.Text = as_rt.Text + StringPool.PooledString287
+                        as_rt.SaveFile(sp, RichTextBoxStreamType.UnicodePlainText)
+
+                    Else
+                        as_rt.SaveFile(sp)
+                    End If
+
+                    MessageBox.Show(StringPool.PooledString768, StringPool.PooledString769, MessageBoxButtons.OK)
+
+                End If
+
+            Else
+                as_rt.SaveFile(sp)
+                MessageBox.Show(StringPool.PooledString768, StringPool.PooledString769, MessageBoxButtons.OK)
+
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub ShowFindPanel()
+
+        FindPanel.Left = 200
+        FindPanel.Top = 200
+        FindPanel.Visible = True
+        FindPanel.BringToFront()
+
+    End Sub
+    Public Sub OpenDocument(ByRef as_rt As RichTextBox, ByRef sp As String)
+        Dim old As Integer = LeftPanel.Height
+        OpenFileDialog1.Filter = StringPool.PooledString770
+        OpenFileDialog1.Title = StringPool.PooledString771
+        OpenFileDialog1.FileName = Nothing
+        OpenFileDialog1.ShowDialog()
+
+        LeftPanel.BringToFront()
+        BrowseButton.Visible = False
+        LeftPanel.Height = 38 'This is set for hide other commands
+        PositionStatusLabel.Text = StringPool.PooledString772
+        TitleLabel.Text = StringPool.PooledString773
+        LeftPanel.Visible = True
+        Application.DoEvents()
+        If Not OpenFileDialog1.FileName = StringPool.PooledString36 Then
+
+            sp = OpenFileDialog1.FileName
+
+            Try
+                ' Check for RTF file
+                If Path.GetExtension(sp).ToLower = StringPool.PooledString774 Then
+                    as_rt.LoadFile(sp, RichTextBoxStreamType.RichText)
+                    as_rt.SelectAll()
+                    as_rt.Copy()
+                    as_rt.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
+                Else
+                    as_rt.LoadFile(sp, RichTextBoxStreamType.UnicodePlainText)
+                End If
+
+                as_rt.SelectionStart = as_rt.Text.Length
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+
+        End If
+
+        PositionStatusLabel.Text = StringPool.PooledString775
+        TitleLabel.Text = StringPool.PooledString776
+        LeftPanel.Visible = False
+        LeftPanel.Height = old 'reset the height
+
+
+        BrowseButton.Visible = True
+
+    End Sub
+
+    Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs)
+        ToolbarPanel.Visible = False
+
+        If SecondRadioButton.Checked Then
+
+            OpenDocument(LogTextBox, StringPool.PooledString36)
+
+            LogTextBox.Focus()
+            LogTextBox.SelectAll()
+            LogTextBox.Copy()
+
+            InputTextBox.SelectionStart = InputTextBox.Text.Length
+
+            InputTextBox.SelectedText = StringPool.PooledString777
+
+
+            InputTextBox.Select(InputTextBox.Text.Length - 1, 1)
+            InputTextBox.Paste()
+
+        ElseIf FirstRadioButton.Checked Then
+
+            OpenDocument(InputTextBox, StringPool.PooledString36)
+
+        End If
+
+    End Sub
+
+    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs)
+        ShowFindPanel()
+
+
+    End Sub
+
+    Private Sub HandleExitClick(ByVal s As Object, ByVal e As EventArgs)
+
+        End
+
+    End Sub
+
+    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs)
+
+
+        FindPanel.Visible = False
+
+
+    End Sub
+
+    Private Sub HandleAboutCloseClick(ByVal s As Object, ByVal e As EventArgs)
+
+
+        TopPanel.Visible = False
+
+
+    End Sub
+
+    Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs)
+
+        TopPanel.Left = 175
+        TopPanel.Top = 200
+        TopPanel.BringToFront()
+        TopPanel.Visible = True
+
+
+    End Sub
+
+    Private Sub HandleOptionsClick(ByVal s As Object, ByVal e As EventArgs)
+
+        j.ChildForms.OptionsForm().ShowDialog()
+
+    End Sub
+
+    Private Sub HandleHelpLinkClick(ByVal s As Object, ByVal e As EventArgs)
+
+        Diagnostics.Process.Start(AppState.HelpUrl)
+
+    End Sub
+
+    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs)
+
+        ClearPanel.Left = 200
+        ClearPanel.Top = 200
+        ClearPanel.Visible = True
+        ClearPanel.BringToFront()
+
+    End Sub
+    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs)
+
+        If (EnableCheckBox.Checked = True) And (ClearInputCheckBox.Checked = True) Then
+
+            OutputTextBox.Text = StringPool.PooledString36
+            InputTextBox.Text = StringPool.PooledString36
+
+        ElseIf EnableCheckBox.Checked = True Then
+
+            OutputTextBox.Text = StringPool.PooledString36
+            PrintButton.Enabled = False
+
+        ElseIf ClearInputCheckBox.Checked = True Then
+
+            InputTextBox.Text = StringPool.PooledString36
+
+        End If
+
+        If OutputTextBox.Text = StringPool.PooledString36 And InputTextBox.Text = StringPool.PooledString36 Then
+
+            ConvertButton.Enabled = False
+            PrintButton.Enabled = False
+
+        End If
+
+        ClearPanel.Visible = False
+
+    End Sub
+    Private Sub HandleTextChanged(s As Object, e As EventArgs)
+
+        On Error Resume Next
+
+        Dim Words As Integer
+        Dim Chars As Integer
+
+        Dim str_con As String = Replace(InputTextBox.Text, StringPool.PooledString286, StringPool.PooledString36, 1, -1, CompareMethod.Binary)
+        str_con = Replace(str_con, StringPool.PooledString454, StringPool.PooledString36, 1, -1, CompareMethod.Binary)
+
+        Chars = str_con.Length
+        Words = InputTextBox.Text.Length
+
+        StatusLabelThree.Text = StringPool.PooledString778 & Words
+        StatusLabelFour.Text = StringPool.PooledString779 & (Words - Chars)
+
+        If InputTextBox.Text.Length > 0 Then
+
+            ConvertButton.Enabled = True
+
+        Else
+
+            ConvertButton.Enabled = False
+
+        End If
+
+    End Sub
+    Private Sub HandlePreviewClick(ByVal s As Object, ByVal e As EventArgs)
+
+
+        On Error Resume Next
+
+        ExportPanel.Visible = False
+
+        Dim appath As String
+
+        appath = Path.GetTempPath
+
+        If RtfRadioButton.Checked Then
+
+
+            If File.Exists(appath + StringPool.PooledString780) Then
+                File.Delete(appath + StringPool.PooledString780)
+            End If
+
+            OutputTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
+
+            Process.Start(appath + StringPool.PooledString780)
+
+        Else
+
+            If File.Exists(appath + StringPool.PooledString781) Then
+                File.Delete(appath + StringPool.PooledString781)
+            End If
+
+            LogTextBox.Text = StringPool.PooledString782 & OutputTextBox.Text & StringPool.PooledString783
+
+            _fileStream = New FileStream(appath + StringPool.PooledString781, FileMode.OpenOrCreate, FileAccess.Write)
+
+            Dim sw As StreamWriter = New StreamWriter(_fileStream)
+
+            LogTextBox.Text = LogTextBox.Text.Replace(StringPool.PooledString454, StringPool.PooledString784)
+
+            sw.Write(LogTextBox.Text)
+
+            sw.Close()
+            _fileStream.Close()
+
+            Process.Start(appath + StringPool.PooledString781)
+
+        End If
+
+    End Sub
+    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs)
+
+
+        ExportPanel.Left = 177
+        ExportPanel.Top = 249
+        OutputTextBox.Focus()
+        ExportPanel.Visible = True
+        ExportPanel.BringToFront()
+
+
+    End Sub
+
+    Private Sub HandleResizeClick(ByVal s As Object, ByVal e As EventArgs) Handles Me.Resize
+
+        Me.Width = 840
+        Me.Height = 546
+
+    End Sub
+
+    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs)
+        ExportPanel.Visible = False
+    End Sub
+
+    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs)
+        ClearPanel.Visible = False
+    End Sub
+
+    Private Sub ConfirmClose(s As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If (MessageBox.Show(StringPool.PooledString785, StringPool.PooledString786, MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK) = False Then
+            e.Cancel = True
+        Else
+
+            e.Cancel = False
+
+
+        End If
+    End Sub
+    Private Sub HandleSaveClick(s As Object, e As EventArgs)
+        ShowLoadingAndWait()
+    End Sub
+    Private Sub HandleLoadClick(s As Object, e As EventArgs)
+        ShowAccountInfo()
+    End Sub
+
+    Private Sub ShowLoadingAndWait()
+        If _lastError.Equals(StringPool.PooledString36) Then
+            Label6.Text = StringPool.PooledString787
+            OtpPanel.BringToFront()
+            OtpPanel.Show()
+            While _lastError = StringPool.PooledString36
+                System.Windows.Forms.Application.DoEvents()
+            End While
+        End If
+        OtpPanel.Hide()
+        SessionHelper.ShowForm(j.ChildForms.AccountForm())
+    End Sub
+    Private Function PostRequest(ByVal requestType As String) As String
+        Dim xx As New WebApi.RequestPayload
+
+        xx.Action = requestType
+        xx.MachineId = AppState.MachineId
+        xx.SerialNumber = AppState.SerialNumber
+        xx.ComputerName = AppState.ComputerName
+        xx.ProductCode = AppState.ProductCode
+
+        Dim payload As WebApi.RequestPayload = xx
+
+        Dim str As String = WebApi.PostJson(StringPool.PooledString788, payload)
+        Return str
+    End Function
+
+
+    Private Sub HandleFormLoad(ByVal s As Object, ByVal e As EventArgs) Handles Me.Shown
+        Me._engine = New ConversionEngine()
+        _engine.ShowDialog()
+
+        Dim ts As New ThreadStart(Sub()
+
+                                      _lastError = PostRequest(AppState.StatusAction)
+                                      If _lastError.Contains(StringPool.PooledString791) Then
+                                          Try
+                                              Dim x As New WebApi.ResponseModel
+
+                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(_lastError)
+                                              If x.Message.Contains(StringPool.PooledString792) Then
+                                                  AppState.IsRegistered = True
+                                                  Dim arr() As String = x.Message.Split("|"c)
+                                                  AppState.StatusMessage = arr(0)
+                                                  AppState.LicenseDetails = arr(1)
+                                                  Try
+                                                      Dim vcur As Integer = Convert.ToInt16(arr(2))
+                                                      If vcur > AppState.CurrentVersion Then
+                                                          MessageBox.Show(StringPool.PooledString793)
+                                                      End If
+                                                  Catch
+                                                  End Try
+
+                                              Else
+                                                  AppState.StatusMessage = x.Message
+                                                  AppState.IsRegistered = False
+                                              End If
+
+                                          Catch ex As Exception
+
+                                              MessageBox.Show(ex.ToString)
+
+                                          End Try
+                                      Else
+                                          Try
+                                              Dim x As New WebApi.ResponseModel
+                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(_lastError)
+                                              AppState.StatusMessage = x.Message
+                                              AppState.IsRegistered = False
+                                          Catch
+                                          End Try
+                                      End If
+
+                                  End Sub)
+        Dim MainThread As New Thread(ts)
+        MainThread.IsBackground = True
+        MainThread.Start()
+    End Sub
+
+
+    Private Sub ConfirmExit(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If (MessageBox.Show(StringPool.PooledString789, StringPool.PooledString790, MessageBoxButtons.YesNo) = DialogResult.Yes) Then
+            Environment.Exit(1)
+        Else
+            e.Cancel = True
+        End If
+    End Sub
+
+
+End Class

@@ -1,0 +1,21 @@
+Friend Class PanelDragger
+    ''' <summary>
+    ''' Shared, so all panels and forms use one grab point; only one drag can run at a time.
+    ''' </summary>
+    Public Shared MouseOffset As New Drawing.Point
+
+    'PANEL MOVEEE
+    Public Shared Sub MovePanel(e As MouseEventArgs, ByRef pnl As Panel, ByVal f As Form)
+        pnl.Left = Control.MousePosition.X - MouseOffset.X - f.Left
+        pnl.Top = Control.MousePosition.Y - MouseOffset.Y - f.Top
+    End Sub
+    Public Shared Sub SetMouseOffset(e As MouseEventArgs, ByRef pnl As Panel)
+        ' Keeps the grabbed spot under the cursor while the panel moves.
+        MouseOffset.X = e.X
+        MouseOffset.Y = e.Y
+    End Sub
+    Public Shared Sub ClearMouseOffset(e As MouseEventArgs, ByRef pnl As Panel)
+        MouseOffset.X = 0
+        MouseOffset.Y = 0
+    End Sub
+End Class
