@@ -31,7 +31,7 @@ Partial Public Class MainForm
   Friend WithEvents ResetButton As Button
   Friend WithEvents FooterPanel As Panel
   Friend WithEvents FooterLabel As Label
-  Friend WithEvents ReplaceButton As Button
+  Friend WithEvents ActionButton As Button
   Friend WithEvents PrintButton As Button
   Friend WithEvents SidePanel As Panel
   Friend WithEvents EnableCheckBox As CheckBox
@@ -39,7 +39,7 @@ Partial Public Class MainForm
   Friend WithEvents InnerPanel As Panel
   Friend WithEvents SaveButton As Button
   Friend WithEvents ExportButton As Button
-  Friend WithEvents ActionPanel As Panel
+  Friend WithEvents DividerPanel As Panel
   Friend WithEvents ErrorLabel As Label
   Friend WithEvents GroupPanel As Panel
   Friend WithEvents FirstRadioButton As RadioButton

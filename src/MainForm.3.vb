@@ -25,7 +25,7 @@ Partial Public Class MainForm
 
     Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
 
-    Private WithEvents panelOtp As Panel
+    Private WithEvents OtpPanel As Panel
 
     Private WithEvents label6 As Label
 

@@ -10,8 +10,6 @@ Imports Text
 Partial Public Class MainForm
     Inherits Form
 
-    Private Declare Auto Function SetWindowText Lib "user32.dll" Alias "SetWindowText" (ByVal hWnd As IntPtr, ByVal lpString As String) As Boolean
-
     Public Sub SaveDocument(ByVal as_rt As RichTextBox, ByVal sp As String)
 
         Try
@@ -50,10 +48,10 @@ Partial Public Class MainForm
 
     Public Sub ShowFindPanel()
 
-        FindPanel.Left = 200
-        FindPanel.Top = 200
-        FindPanel.Visible = True
-        FindPanel.BringToFront()
+        ToolbarPanel.Left = 200
+        ToolbarPanel.Top = 200
+        ToolbarPanel.Visible = True
+        ToolbarPanel.BringToFront()
 
     End Sub
     Public Sub OpenDocument(ByRef as_rt As RichTextBox, ByRef sp As String)
@@ -105,7 +103,7 @@ Partial Public Class MainForm
     Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs)
         ToolbarPanel.Visible = False
 
-        If SecondRadioButton.Checked Then
+        If ToolbarSecondRadioButton.Checked Then
 
             OpenDocument(LogTextBox, StringPool.PooledString36)
 
@@ -121,7 +119,7 @@ Partial Public Class MainForm
             InputTextBox.Select(InputTextBox.Text.Length - 1, 1)
             InputTextBox.Paste()
 
-        ElseIf FirstRadioButton.Checked Then
+        ElseIf ToolbarFirstRadioButton.Checked Then
 
             OpenDocument(InputTextBox, StringPool.PooledString36)
 
@@ -144,7 +142,7 @@ Partial Public Class MainForm
     Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs)
 
 
-        FindPanel.Visible = False
+        ToolbarPanel.Visible = False
 
 
     End Sub
@@ -181,38 +179,38 @@ Partial Public Class MainForm
 
     Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs)
 
-        ClearPanel.Left = 200
-        ClearPanel.Top = 200
-        ClearPanel.Visible = True
-        ClearPanel.BringToFront()
+        SidePanel.Left = 200
+        SidePanel.Top = 200
+        SidePanel.Visible = True
+        SidePanel.BringToFront()
 
     End Sub
     Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs)
 
-        If (EnableCheckBox.Checked = True) And (ClearInputCheckBox.Checked = True) Then
+        If (EnableCheckBox.Checked = True) And (ShowCheckBox.Checked = True) Then
 
-            OutputTextBox.Text = StringPool.PooledString36
+            PreviewTextBox.Text = StringPool.PooledString36
             InputTextBox.Text = StringPool.PooledString36
 
         ElseIf EnableCheckBox.Checked = True Then
 
-            OutputTextBox.Text = StringPool.PooledString36
+            PreviewTextBox.Text = StringPool.PooledString36
             PrintButton.Enabled = False
 
-        ElseIf ClearInputCheckBox.Checked = True Then
+        ElseIf ShowCheckBox.Checked = True Then
 
             InputTextBox.Text = StringPool.PooledString36
 
         End If
 
-        If OutputTextBox.Text = StringPool.PooledString36 And InputTextBox.Text = StringPool.PooledString36 Then
+        If PreviewTextBox.Text = StringPool.PooledString36 And InputTextBox.Text = StringPool.PooledString36 Then
 
             ConvertButton.Enabled = False
             PrintButton.Enabled = False
 
         End If
 
-        ClearPanel.Visible = False
+        SidePanel.Visible = False
 
     End Sub
     Private Sub HandleTextChanged(s As Object, e As EventArgs)
@@ -247,20 +245,20 @@ Partial Public Class MainForm
 
         On Error Resume Next
 
-        ExportPanel.Visible = False
+        GroupPanel.Visible = False
 
         Dim appath As String
 
         appath = Path.GetTempPath
 
-        If RtfRadioButton.Checked Then
+        If FirstRadioButton.Checked Then
 
 
             If File.Exists(appath + StringPool.PooledString780) Then
                 File.Delete(appath + StringPool.PooledString780)
             End If
 
-            OutputTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
+            PreviewTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
 
             Process.Start(appath + StringPool.PooledString780)
 
@@ -270,7 +268,7 @@ Partial Public Class MainForm
                 File.Delete(appath + StringPool.PooledString781)
             End If
 
-            LogTextBox.Text = StringPool.PooledString782 & OutputTextBox.Text & StringPool.PooledString783
+            LogTextBox.Text = StringPool.PooledString782 & PreviewTextBox.Text & StringPool.PooledString783
 
             _fileStream = New FileStream(appath + StringPool.PooledString781, FileMode.OpenOrCreate, FileAccess.Write)
 
@@ -291,11 +289,11 @@ Partial Public Class MainForm
     Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs)
 
 
-        ExportPanel.Left = 177
-        ExportPanel.Top = 249
-        OutputTextBox.Focus()
-        ExportPanel.Visible = True
-        ExportPanel.BringToFront()
+        GroupPanel.Left = 177
+        GroupPanel.Top = 249
+        PreviewTextBox.Focus()
+        GroupPanel.Visible = True
+        GroupPanel.BringToFront()
 
 
     End Sub
@@ -308,11 +306,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HandleInsertCloseClick(s As Object, e As EventArgs)
-        ExportPanel.Visible = False
+        GroupPanel.Visible = False
     End Sub
 
     Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs)
-        ClearPanel.Visible = False
+        SidePanel.Visible = False
     End Sub
 
     Private Sub ConfirmClose(s As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -342,6 +340,9 @@ Partial Public Class MainForm
             End While
         End If
         OtpPanel.Hide()
+        SessionHelper.ShowForm(j.ChildForms.AccountForm())
+    End Sub
+    Private Sub ShowAccountInfo()
         SessionHelper.ShowForm(j.ChildForms.AccountForm())
     End Sub
     Private Function PostRequest(ByVal requestType As String) As String

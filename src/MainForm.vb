@@ -40,7 +40,6 @@ Partial Public Class MainForm
     Friend WithEvents _modeStatusLabel As ToolStripStatusLabel
     Friend WithEvents _linesStatusLabel As ToolStripStatusLabel
     Friend WithEvents _tempTextBox As RichTextBox
-    Friend WithEvents _aboutMenuItem As ToolStripMenuItem
     Friend WithEvents _aboutSeparator As ToolStripSeparator
     Friend WithEvents _activateMenuItem As ToolStripMenuItem
     Friend WithEvents _feedbackPanel As Panel
@@ -57,7 +56,6 @@ Partial Public Class MainForm
     Friend WithEvents _exitButton As Button
     Friend WithEvents _exitInfoPanel As Panel
     Friend WithEvents _exitMessageLabel As Label
-    Friend WithEvents _resetButton As Button
     Friend WithEvents _openAsButton As Button
     Friend WithEvents _resetPanel As Panel
     Friend WithEvents _targetCheckBox As CheckBox
@@ -77,16 +75,11 @@ Partial Public Class MainForm
     Friend WithEvents _browserRadioButton As RadioButton
     Friend WithEvents _browserInfoPanel As Panel
     Friend WithEvents _wordStatusLabel As ToolStripStatusLabel
-    Friend WithEvents _statusPanel As Panel
-    Friend WithEvents _convertMenu As ToolStripMenuItem
     Friend WithEvents _layoutTable1 As TableLayoutPanel
     Friend WithEvents _bottomPanel As Panel
     Friend WithEvents _bottomLayoutPanel As TableLayoutPanel
     Friend WithEvents _buttonLayoutPanel As TableLayoutPanel
     Friend WithEvents _footerLayoutPanel As TableLayoutPanel
-    Friend WithEvents _otpPanel As Panel
-    Friend WithEvents _captionLabel As Label
-    Friend WithEvents _hintLabel As Label
     ''' <summary>
     ''' This stays Nothing until an array is assigned.
     ''' </summary>
