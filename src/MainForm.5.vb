@@ -46,6 +46,10 @@ Partial Public Class MainForm
         End Try
     End Sub
 
+    Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles UndoMenuItem.Click, ConfirmButton.Click
+        SaveDocument(PreviewTextBox, _exportFolder)
+    End Sub
+
     Public Sub ShowFindPanel()
 
         ToolbarPanel.Left = 200
@@ -100,7 +104,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs) Handles ReloadButton.Click
         ToolbarPanel.Visible = False
 
         If ToolbarSecondRadioButton.Checked Then
@@ -127,19 +131,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click, ImportMenuItem.Click
         ShowFindPanel()
 
 
     End Sub
 
-    Private Sub HandleExitClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleExitClick(ByVal s As Object, ByVal e As EventArgs) Handles ToolsMenuItem.Click
 
         End
 
     End Sub
 
-    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles ToolbarSaveButton.Click
 
 
         ToolbarPanel.Visible = False
@@ -147,7 +151,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleAboutCloseClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleAboutCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles OkButton.Click
 
 
         TopPanel.Visible = False
@@ -155,7 +159,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs) Handles FileMenuItem.Click
 
         TopPanel.Left = 175
         TopPanel.Top = 200
@@ -165,19 +169,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleOptionsClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleOptionsClick(ByVal s As Object, ByVal e As EventArgs) Handles CopyMenuItem.Click, SettingsMenuItem.Click
 
         j.ChildForms.OptionsForm().ShowDialog()
 
     End Sub
 
-    Private Sub HandleHelpLinkClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleHelpLinkClick(ByVal s As Object, ByVal e As EventArgs) Handles HelpMenuItem.Click
 
         Diagnostics.Process.Start(AppState.HelpUrl)
 
     End Sub
 
-    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs) Handles ActionButton.Click
 
         SidePanel.Left = 200
         SidePanel.Top = 200
@@ -185,7 +189,7 @@ Partial Public Class MainForm
         SidePanel.BringToFront()
 
     End Sub
-    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs) Handles ExportButton.Click
 
         If (EnableCheckBox.Checked = True) And (ShowCheckBox.Checked = True) Then
 
@@ -213,7 +217,7 @@ Partial Public Class MainForm
         SidePanel.Visible = False
 
     End Sub
-    Private Sub HandleTextChanged(s As Object, e As EventArgs)
+    Private Sub HandleTextChanged(s As Object, e As EventArgs) Handles InputTextBox.TextChanged
 
         On Error Resume Next
 
@@ -240,7 +244,11 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub HandlePreviewClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleBoxTextChanged(s As Object, e As EventArgs) Handles InputTextBox.TextChanged, PreviewTextBox.TextChanged
+        ActionButton.Enabled = InputTextBox.TextLength > 0 Or PreviewTextBox.TextLength > 0
+        PrintButton.Enabled = PreviewTextBox.TextLength > 0
+    End Sub
+    Private Sub HandlePreviewClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearButton.Click
 
 
         On Error Resume Next
@@ -286,7 +294,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs) Handles PrintButton.Click, ExportMenuItem.Click
 
 
         GroupPanel.Left = 177
@@ -305,11 +313,40 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs)
+    Private Function FocusedTextBox() As RichTextBox
+        Return If(PreviewTextBox.Focused, PreviewTextBox, InputTextBox)
+    End Function
+    Private Sub HandleUndoClick(s As Object, e As EventArgs) Handles OpenMenuItem.Click
+        FocusedTextBox().Undo()
+    End Sub
+    Private Sub HandleCopyClick(s As Object, e As EventArgs) Handles SaveMenuItem.Click
+        FocusedTextBox().Copy()
+    End Sub
+    Private Sub HandleCutClick(s As Object, e As EventArgs) Handles SaveAsMenuItem.Click
+        FocusedTextBox().Cut()
+    End Sub
+    Private Sub HandlePasteClick(s As Object, e As EventArgs) Handles PrintMenuItem.Click
+        FocusedTextBox().Paste()
+    End Sub
+    Private Sub HandleSelectAllClick(s As Object, e As EventArgs) Handles MainEditMenuItem.Click
+        FocusedTextBox().SelectAll()
+    End Sub
+
+    Private Sub HandlePanelMouseDown(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseDown, TopPanel.MouseDown, SidePanel.MouseDown, GroupPanel.MouseDown, LeftPanel.MouseDown
+        PanelDragger.SetMouseOffset(e, CType(s, Panel))
+    End Sub
+    Private Sub HandlePanelMouseMove(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseMove, TopPanel.MouseMove, SidePanel.MouseMove, GroupPanel.MouseMove, LeftPanel.MouseMove
+        If e.Button = MouseButtons.Left Then PanelDragger.MovePanel(e, CType(s, Panel), Me)
+    End Sub
+    Private Sub HandlePanelMouseUp(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseUp, TopPanel.MouseUp, SidePanel.MouseUp, GroupPanel.MouseUp, LeftPanel.MouseUp
+        PanelDragger.ClearMouseOffset(e, CType(s, Panel))
+    End Sub
+
+    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs) Handles BrowseButton.Click
         GroupPanel.Visible = False
     End Sub
 
-    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs)
+    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs) Handles SaveButton.Click
         SidePanel.Visible = False
     End Sub
 
@@ -323,10 +360,10 @@ Partial Public Class MainForm
 
         End If
     End Sub
-    Private Sub HandleSaveClick(s As Object, e As EventArgs)
+    Private Sub HandleSaveClick(s As Object, e As EventArgs) Handles EditMenuItem.Click
         ShowLoadingAndWait()
     End Sub
-    Private Sub HandleLoadClick(s As Object, e As EventArgs)
+    Private Sub HandleLoadClick(s As Object, e As EventArgs) Handles CancelButton.Click
         ShowAccountInfo()
     End Sub
 
