@@ -404,12 +404,12 @@ Partial Public Class MainForm
 
         Dim ts As New ThreadStart(Sub()
 
-                                      _lastError = PostRequest(AppState.StatusAction)
-                                      If _lastError.Contains(StringPool.PooledString791) Then
+                                      Dim answer As String = PostRequest(AppState.StatusAction)
+                                      If answer.Contains(StringPool.PooledString791) Then
                                           Try
                                               Dim x As New WebApi.ResponseModel
 
-                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(_lastError)
+                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(answer)
                                               If x.Message.Contains(StringPool.PooledString792) Then
                                                   AppState.IsRegistered = True
                                                   Dim arr() As String = x.Message.Split("|"c)
@@ -436,12 +436,14 @@ Partial Public Class MainForm
                                       Else
                                           Try
                                               Dim x As New WebApi.ResponseModel
-                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(_lastError)
+                                              x = JsonConvert.DeserializeObject(Of WebApi.ResponseModel)(answer)
                                               AppState.StatusMessage = x.Message
                                               AppState.IsRegistered = False
                                           Catch
                                           End Try
                                       End If
+                                      ' Set last, so that the wait in ShowLoadingAndWait ends with the status read.
+                                      _lastError = answer
 
                                   End Sub)
         Dim MainThread As New Thread(ts)

@@ -7,6 +7,8 @@ Friend Class DialogAnswer
 
     Private ReadOnly _timer As New Timer With {.Interval = 100}
     Public Answered As Integer
+    ''' <summary>The texts of the controls on each form answered.</summary>
+    Public ReadOnly Shown As New List(Of String)
 
     ''' <summary>
     ''' Answers each modal form with the result, after setting the file dialog's FileName (the program
@@ -16,6 +18,7 @@ Friend Class DialogAnswer
         AddHandler _timer.Tick, Sub()
                                     For Each shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
                                         If dialog IsNot Nothing Then dialog.FileName = fileName
+                                        Me.Shown.Add(String.Join(" ", shown.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                         shown.DialogResult = result
                                         Answered += 1
                                     Next
