@@ -16,10 +16,10 @@ Friend Class DialogAnswer
     ''' </summary>
     Public Sub New(result As DialogResult, Optional dialog As FileDialog = Nothing, Optional fileName As String = Nothing)
         AddHandler _timer.Tick, Sub()
-                                    For Each shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
+                                    For Each dialogForm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
                                         If dialog IsNot Nothing Then dialog.FileName = fileName
-                                        Me.Shown.Add(String.Join(" ", shown.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                                        shown.DialogResult = result
+                                        Shown.Add(String.Join(" ", dialogForm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                        dialogForm.DialogResult = result
                                         Answered += 1
                                     Next
                                 End Sub
