@@ -6,9 +6,14 @@ Friend Class DialogAnswer
     Implements IDisposable
 
     Private ReadOnly _timer As New Timer With {.Interval = 100}
-    Public Answered As Integer
     ''' <summary>The texts of the controls on each form answered.</summary>
     Public ReadOnly Shown As New List(Of String)
+
+    Public ReadOnly Property Answered As Integer
+        Get
+            Return Shown.Count
+        End Get
+    End Property
 
     ''' <summary>
     ''' Answers each modal form with the result, after setting the file dialog's FileName (the program
@@ -20,7 +25,6 @@ Friend Class DialogAnswer
                                         If dialog IsNot Nothing Then dialog.FileName = fileName
                                         Shown.Add(String.Join(" ", dialogForm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                         dialogForm.DialogResult = result
-                                        Answered += 1
                                     Next
                                 End Sub
         _timer.Start()
