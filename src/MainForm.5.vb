@@ -109,7 +109,9 @@ Partial Public Class MainForm
 
         If ToolbarSecondRadioButton.Checked Then
 
+            LogTextBox.Clear()
             OpenDocument(LogTextBox, StringPool.PooledString36)
+            If LogTextBox.TextLength = 0 Then Return
 
             LogTextBox.Focus()
             LogTextBox.SelectAll()
@@ -268,7 +270,7 @@ Partial Public Class MainForm
 
             PreviewTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
 
-            Process.Start(appath + StringPool.PooledString780)
+            If Err.Number = 0 Then Process.Start(appath + StringPool.PooledString780)
 
         Else
 
@@ -289,7 +291,7 @@ Partial Public Class MainForm
             sw.Close()
             _fileStream.Close()
 
-            Process.Start(appath + StringPool.PooledString781)
+            If Err.Number = 0 Then Process.Start(appath + StringPool.PooledString781)
 
         End If
 
@@ -453,6 +455,7 @@ Partial Public Class MainForm
 
 
     Private Sub ConfirmExit(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.Cancel Then Return
         If (MessageBox.Show(StringPool.PooledString789, StringPool.PooledString790, MessageBoxButtons.YesNo) = DialogResult.Yes) Then
             Environment.Exit(1)
         Else

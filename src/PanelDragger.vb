@@ -6,8 +6,8 @@ Friend Class PanelDragger
 
     'PANEL MOVEEE
     Public Shared Sub MovePanel(e As MouseEventArgs, ByRef pnl As Panel, ByVal f As Form)
-        pnl.Left = Control.MousePosition.X - MouseOffset.X - f.Left
-        pnl.Top = Control.MousePosition.Y - MouseOffset.Y - f.Top
+        pnl.Left = f.PointToClient(Control.MousePosition).X - MouseOffset.X
+        pnl.Top = f.PointToClient(Control.MousePosition).Y - MouseOffset.Y
     End Sub
     Public Shared Sub SetMouseOffset(e As MouseEventArgs, ByRef pnl As Panel)
         ' Keeps the grabbed spot under the cursor while the panel moves.

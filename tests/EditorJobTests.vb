@@ -48,6 +48,13 @@ Public Class EditorJobTests
 
         Assert.StartsWith("first", form.InputTextBox.Text)
         Assert.EndsWith("second", form.InputTextBox.Text.TrimEnd())
+
+        Dim appended As String = form.InputTextBox.Text
+        Using New DialogAnswer(DialogResult.Cancel)
+            form.ImportMenuItem.PerformClick()
+            form.ReloadButton.PerformClick()
+        End Using
+        Assert.Equal(appended, form.InputTextBox.Text)
     End Sub
 
     <Theory>
@@ -194,7 +201,11 @@ Public Class EditorJobTests
     <Fact>
     Public Sub ClosingAsksFirstAndTheSizeStaysFixed()
         Dim form As MainForm = StartForm()
-        Using answer As New DialogAnswer(DialogResult.No)
+        Using answer As New DialogAnswer(DialogResult.Cancel)
+            form.Close()
+            Assert.Equal(1, answer.Answered)
+        End Using
+        Using answer As New DialogAnswer(DialogResult.OK)
             form.Close()
             Assert.Equal(2, answer.Answered)
         End Using
