@@ -9,9 +9,9 @@ Partial Public Class MainForm
   Friend WithEvents StatusLabelTwo As ToolStripStatusLabel
   Friend WithEvents StatusLabelThree As ToolStripStatusLabel
   Friend WithEvents LogTextBox As RichTextBox
-  Friend WithEvents FileMenuItem As ToolStripMenuItem
+  Friend WithEvents AboutMenuItem As ToolStripMenuItem
   Friend WithEvents MenuSeparator As ToolStripSeparator
-  Friend WithEvents EditMenuItem As ToolStripMenuItem
+  Friend WithEvents AccountMenuItem As ToolStripMenuItem
   Friend WithEvents TopPanel As Panel
   Friend WithEvents TitleLabel As Label
   Friend WithEvents HeaderPanel As Panel
@@ -52,5 +52,5 @@ Partial Public Class MainForm
   Friend WithEvents OptionsPanel As Panel
   Friend WithEvents StatusLabelFour As ToolStripStatusLabel
   Friend WithEvents StatusPanel As Panel
-  Friend WithEvents ToolsMenuItem As ToolStripMenuItem
+  Friend WithEvents ExitMenuItem As ToolStripMenuItem
 End Class

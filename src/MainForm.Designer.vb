@@ -3,15 +3,15 @@ Partial Public Class MainForm
 
     Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
     Friend WithEvents MainMenuBar As System.Windows.Forms.MenuStrip
-    Friend WithEvents MainFileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveAsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MainMenuSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MainEditMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InputTextBox As RichTextBox
     Friend WithEvents PreviewTextBox As RichTextBox
     Friend WithEvents EditorContextMenu As System.Windows.Forms.ContextMenuStrip
@@ -22,11 +22,11 @@ Partial Public Class MainForm
     Friend WithEvents SettingsMenuItem As ToolStripMenuItem
     Friend WithEvents HelpMenuItem As ToolStripMenuItem
     Friend WithEvents HelpSeparator As ToolStripSeparator
-    Friend WithEvents AboutMenuItem As ToolStripMenuItem
-    Friend WithEvents ExitMenuItem As ToolStripMenuItem
+    Friend WithEvents FileMenu As ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenSeparator As ToolStripSeparator
+    Friend WithEvents SaveMenuItem As ToolStripMenuItem
     Friend WithEvents ExitSeparator As ToolStripSeparator
-    Friend WithEvents UndoMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolsSeparator As ToolStripSeparator
     Friend WithEvents InfoPanel As Panel
     Friend WithEvents InfoTitleLabel As Label
     Friend WithEvents StatusLabel As Label

@@ -46,7 +46,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles UndoMenuItem.Click, ConfirmButton.Click
+    Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles SaveMenuItem.Click, ConfirmButton.Click
         SaveDocument(PreviewTextBox, _exportFolder)
     End Sub
 
@@ -133,13 +133,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click, ImportMenuItem.Click
+    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenMenuItem.Click, ImportMenuItem.Click
         ShowFindPanel()
 
 
     End Sub
 
-    Private Sub HandleExitClick(ByVal s As Object, ByVal e As EventArgs) Handles ToolsMenuItem.Click
+    Private Sub HandleExitClick(ByVal s As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click
 
         End
 
@@ -161,7 +161,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs) Handles FileMenuItem.Click
+    Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs) Handles AboutMenuItem.Click
 
         TopPanel.Left = 175
         TopPanel.Top = 200
@@ -171,7 +171,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleOptionsClick(ByVal s As Object, ByVal e As EventArgs) Handles CopyMenuItem.Click, SettingsMenuItem.Click
+    Private Sub HandleOptionsClick(ByVal s As Object, ByVal e As EventArgs) Handles OptionsMenuItem.Click, SettingsMenuItem.Click
 
         j.ChildForms.OptionsForm().ShowDialog()
 
@@ -318,19 +318,19 @@ Partial Public Class MainForm
     Private Function FocusedTextBox() As RichTextBox
         Return If(PreviewTextBox.Focused, PreviewTextBox, InputTextBox)
     End Function
-    Private Sub HandleUndoClick(s As Object, e As EventArgs) Handles OpenMenuItem.Click
+    Private Sub HandleUndoClick(s As Object, e As EventArgs) Handles UndoMenuItem.Click
         FocusedTextBox().Undo()
     End Sub
-    Private Sub HandleCopyClick(s As Object, e As EventArgs) Handles SaveMenuItem.Click
+    Private Sub HandleCopyClick(s As Object, e As EventArgs) Handles CopyMenuItem.Click
         FocusedTextBox().Copy()
     End Sub
-    Private Sub HandleCutClick(s As Object, e As EventArgs) Handles SaveAsMenuItem.Click
+    Private Sub HandleCutClick(s As Object, e As EventArgs) Handles CutMenuItem.Click
         FocusedTextBox().Cut()
     End Sub
-    Private Sub HandlePasteClick(s As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub HandlePasteClick(s As Object, e As EventArgs) Handles PasteMenuItem.Click
         FocusedTextBox().Paste()
     End Sub
-    Private Sub HandleSelectAllClick(s As Object, e As EventArgs) Handles MainEditMenuItem.Click
+    Private Sub HandleSelectAllClick(s As Object, e As EventArgs) Handles SelectAllMenuItem.Click
         FocusedTextBox().SelectAll()
     End Sub
 
@@ -362,7 +362,7 @@ Partial Public Class MainForm
 
         End If
     End Sub
-    Private Sub HandleSaveClick(s As Object, e As EventArgs) Handles EditMenuItem.Click
+    Private Sub HandleSaveClick(s As Object, e As EventArgs) Handles AccountMenuItem.Click
         ShowLoadingAndWait()
     End Sub
     Private Sub HandleLoadClick(s As Object, e As EventArgs) Handles CancelButton.Click

@@ -36,25 +36,25 @@ Partial Public Class MainForm
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
         Me.MainMenuBar = New System.Windows.Forms.MenuStrip()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.ConvertMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UndoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MainFileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ConvertMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveAsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MainMenuSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.MainEditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UndoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.SelectAllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AccountMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoPanel = New System.Windows.Forms.Panel()
         Me.InfoTitleLabel = New System.Windows.Forms.Label()
         Me.StatusLabel = New System.Windows.Forms.Label()
@@ -366,33 +366,33 @@ Partial Public Class MainForm
         Me.MainMenuBar.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainMenuBar.Font = New System.Drawing.Font(StringPool.PooledString169(), 9.0!)
         Me.MainMenuBar.GripStyle = System.Windows.Forms.ToolStripGripStyle.Visible
-        Me.MainMenuBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem, Me.MainFileMenuItem, Me.CutMenuItem})
+        Me.MainMenuBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.HelpMenu})
         Me.MainMenuBar.Location = New System.Drawing.Point(0, 0)
         Me.MainMenuBar.Name = StringPool.PooledString170()
         Me.MainMenuBar.Size = New System.Drawing.Size(420, 28)
         Me.MainMenuBar.TabIndex = 26
         Me.MainMenuBar.Text = StringPool.PooledString170()
         '
-        'AboutMenuItem
+        'FileMenu
         '
-        Me.AboutMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitMenuItem, Me.ExitSeparator, Me.ConvertMenu, Me.UndoMenuItem, Me.ToolsSeparator, Me.ToolsMenuItem})
-        Me.AboutMenuItem.Image = CType(Images.FileImage, System.Drawing.Image)
-        Me.AboutMenuItem.Name = StringPool.PooledString171()
-        Me.AboutMenuItem.Size = New System.Drawing.Size(53, 24)
-        Me.AboutMenuItem.Text = StringPool.PooledString172()
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.OpenSeparator, Me.ConvertMenu, Me.SaveMenuItem, Me.ExitSeparator, Me.ExitMenuItem})
+        Me.FileMenu.Image = CType(Images.FileImage, System.Drawing.Image)
+        Me.FileMenu.Name = StringPool.PooledString171()
+        Me.FileMenu.Size = New System.Drawing.Size(53, 24)
+        Me.FileMenu.Text = StringPool.PooledString172()
         '
-        'ExitMenuItem
+        'OpenMenuItem
         '
-        Me.ExitMenuItem.Image = CType(Images.OpenImage, System.Drawing.Image)
-        Me.ExitMenuItem.Name = StringPool.PooledString173()
-        Me.ExitMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
-        Me.ExitMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.ExitMenuItem.Text = StringPool.PooledString174()
+        Me.OpenMenuItem.Image = CType(Images.OpenImage, System.Drawing.Image)
+        Me.OpenMenuItem.Name = StringPool.PooledString173()
+        Me.OpenMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.OpenMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.OpenMenuItem.Text = StringPool.PooledString174()
         '
-        'ExitSeparator
+        'OpenSeparator
         '
-        Me.ExitSeparator.Name = StringPool.PooledString175()
-        Me.ExitSeparator.Size = New System.Drawing.Size(232, 6)
+        Me.OpenSeparator.Name = StringPool.PooledString175()
+        Me.OpenSeparator.Size = New System.Drawing.Size(232, 6)
         '
         'ConvertMenu
         '
@@ -402,110 +402,110 @@ Partial Public Class MainForm
         Me.ConvertMenu.Size = New System.Drawing.Size(235, 22)
         Me.ConvertMenu.Text = StringPool.PooledString177()
         '
-        'UndoMenuItem
-        '
-        Me.UndoMenuItem.Image = CType(Images.SaveImage, System.Drawing.Image)
-        Me.UndoMenuItem.Name = StringPool.PooledString178()
-        Me.UndoMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.UndoMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.UndoMenuItem.Text = StringPool.PooledString179()
-        '
-        'ToolsSeparator
-        '
-        Me.ToolsSeparator.Name = StringPool.PooledString180()
-        Me.ToolsSeparator.Size = New System.Drawing.Size(232, 6)
-        '
-        'ToolsMenuItem
-        '
-        Me.ToolsMenuItem.Image = CType(Images.ExitImage, System.Drawing.Image)
-        Me.ToolsMenuItem.Name = StringPool.PooledString181()
-        Me.ToolsMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.ToolsMenuItem.Text = StringPool.PooledString182()
-        '
-        'MainFileMenuItem
-        '
-        Me.MainFileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.SaveMenuItem, Me.SaveAsMenuItem, Me.PrintMenuItem, Me.MainMenuSeparator, Me.MainEditMenuItem})
-        Me.MainFileMenuItem.Image = CType(Images.EditImage, System.Drawing.Image)
-        Me.MainFileMenuItem.Name = StringPool.PooledString183()
-        Me.MainFileMenuItem.Size = New System.Drawing.Size(55, 24)
-        Me.MainFileMenuItem.Text = StringPool.PooledString184()
-        '
-        'OpenMenuItem
-        '
-        Me.OpenMenuItem.Image = CType(Images.UndoImage, System.Drawing.Image)
-        Me.OpenMenuItem.Name = StringPool.PooledString185()
-        Me.OpenMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
-        Me.OpenMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.OpenMenuItem.Text = StringPool.PooledString186()
-        '
         'SaveMenuItem
         '
-        Me.SaveMenuItem.Image = CType(Images.CopyImage, System.Drawing.Image)
-        Me.SaveMenuItem.Name = StringPool.PooledString187()
-        Me.SaveMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
-        Me.SaveMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.SaveMenuItem.Text = StringPool.PooledString188()
+        Me.SaveMenuItem.Image = CType(Images.SaveImage, System.Drawing.Image)
+        Me.SaveMenuItem.Name = StringPool.PooledString178()
+        Me.SaveMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SaveMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.SaveMenuItem.Text = StringPool.PooledString179()
         '
-        'SaveAsMenuItem
+        'ExitSeparator
         '
-        Me.SaveAsMenuItem.Image = CType(Images.CutImage, System.Drawing.Image)
-        Me.SaveAsMenuItem.Name = StringPool.PooledString189()
-        Me.SaveAsMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
-        Me.SaveAsMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.SaveAsMenuItem.Text = StringPool.PooledString190()
+        Me.ExitSeparator.Name = StringPool.PooledString180()
+        Me.ExitSeparator.Size = New System.Drawing.Size(232, 6)
         '
-        'PrintMenuItem
+        'ExitMenuItem
         '
-        Me.PrintMenuItem.Image = CType(Images.PasteImage, System.Drawing.Image)
-        Me.PrintMenuItem.Name = StringPool.PooledString191()
-        Me.PrintMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.PrintMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.PrintMenuItem.Text = StringPool.PooledString192()
+        Me.ExitMenuItem.Image = CType(Images.ExitImage, System.Drawing.Image)
+        Me.ExitMenuItem.Name = StringPool.PooledString181()
+        Me.ExitMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.ExitMenuItem.Text = StringPool.PooledString182()
         '
-        'MainMenuSeparator
+        'EditMenu
         '
-        Me.MainMenuSeparator.Name = StringPool.PooledString193()
-        Me.MainMenuSeparator.Size = New System.Drawing.Size(161, 6)
+        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoMenuItem, Me.CopyMenuItem, Me.CutMenuItem, Me.PasteMenuItem, Me.EditSeparator, Me.SelectAllMenuItem})
+        Me.EditMenu.Image = CType(Images.EditImage, System.Drawing.Image)
+        Me.EditMenu.Name = StringPool.PooledString183()
+        Me.EditMenu.Size = New System.Drawing.Size(55, 24)
+        Me.EditMenu.Text = StringPool.PooledString184()
         '
-        'MainEditMenuItem
+        'UndoMenuItem
         '
-        Me.MainEditMenuItem.Image = CType(Images.SelectAllImage, System.Drawing.Image)
-        Me.MainEditMenuItem.Name = StringPool.PooledString194()
-        Me.MainEditMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
-        Me.MainEditMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.MainEditMenuItem.Text = StringPool.PooledString195()
+        Me.UndoMenuItem.Image = CType(Images.UndoImage, System.Drawing.Image)
+        Me.UndoMenuItem.Name = StringPool.PooledString185()
+        Me.UndoMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
+        Me.UndoMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.UndoMenuItem.Text = StringPool.PooledString186()
+        '
+        'CopyMenuItem
+        '
+        Me.CopyMenuItem.Image = CType(Images.CopyImage, System.Drawing.Image)
+        Me.CopyMenuItem.Name = StringPool.PooledString187()
+        Me.CopyMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.CopyMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.CopyMenuItem.Text = StringPool.PooledString188()
         '
         'CutMenuItem
         '
-        Me.CutMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.MenuSeparator, Me.CopyMenuItem, Me.EditMenuItem})
-        Me.CutMenuItem.Image = CType(Images.ToolsImage, System.Drawing.Image)
-        Me.CutMenuItem.Name = StringPool.PooledString196()
-        Me.CutMenuItem.Size = New System.Drawing.Size(60, 24)
-        Me.CutMenuItem.Text = StringPool.PooledString197()
+        Me.CutMenuItem.Image = CType(Images.CutImage, System.Drawing.Image)
+        Me.CutMenuItem.Name = StringPool.PooledString189()
+        Me.CutMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.CutMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.CutMenuItem.Text = StringPool.PooledString190()
         '
-        'FileMenuItem
+        'PasteMenuItem
         '
-        Me.FileMenuItem.Name = StringPool.PooledString198()
-        Me.FileMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.FileMenuItem.Text = StringPool.PooledString35()
+        Me.PasteMenuItem.Image = CType(Images.PasteImage, System.Drawing.Image)
+        Me.PasteMenuItem.Name = StringPool.PooledString191()
+        Me.PasteMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.PasteMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PasteMenuItem.Text = StringPool.PooledString192()
+        '
+        'EditSeparator
+        '
+        Me.EditSeparator.Name = StringPool.PooledString193()
+        Me.EditSeparator.Size = New System.Drawing.Size(161, 6)
+        '
+        'SelectAllMenuItem
+        '
+        Me.SelectAllMenuItem.Image = CType(Images.SelectAllImage, System.Drawing.Image)
+        Me.SelectAllMenuItem.Name = StringPool.PooledString194()
+        Me.SelectAllMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.SelectAllMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.SelectAllMenuItem.Text = StringPool.PooledString195()
+        '
+        'HelpMenu
+        '
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem, Me.MenuSeparator, Me.OptionsMenuItem, Me.AccountMenuItem})
+        Me.HelpMenu.Image = CType(Images.ToolsImage, System.Drawing.Image)
+        Me.HelpMenu.Name = StringPool.PooledString196()
+        Me.HelpMenu.Size = New System.Drawing.Size(60, 24)
+        Me.HelpMenu.Text = StringPool.PooledString197()
+        '
+        'AboutMenuItem
+        '
+        Me.AboutMenuItem.Name = StringPool.PooledString198()
+        Me.AboutMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.AboutMenuItem.Text = StringPool.PooledString35()
         '
         'MenuSeparator
         '
         Me.MenuSeparator.Name = StringPool.PooledString199()
         Me.MenuSeparator.Size = New System.Drawing.Size(151, 6)
         '
-        'CopyMenuItem
+        'OptionsMenuItem
         '
-        Me.CopyMenuItem.Image = CType(Images.OptionImage, System.Drawing.Image)
-        Me.CopyMenuItem.Name = StringPool.PooledString200()
-        Me.CopyMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.CopyMenuItem.Text = StringPool.PooledString201()
+        Me.OptionsMenuItem.Image = CType(Images.OptionImage, System.Drawing.Image)
+        Me.OptionsMenuItem.Name = StringPool.PooledString200()
+        Me.OptionsMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.OptionsMenuItem.Text = StringPool.PooledString201()
         '
-        'EditMenuItem
+        'AccountMenuItem
         '
-        Me.EditMenuItem.Name = StringPool.PooledString202()
-        Me.EditMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.EditMenuItem.Text = StringPool.PooledString203()
+        Me.AccountMenuItem.Name = StringPool.PooledString202()
+        Me.AccountMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.AccountMenuItem.Text = StringPool.PooledString203()
         '
         'InfoPanel
         '

@@ -24,7 +24,7 @@ Public Class EditorJobTests
         End If
 
         Using New DialogAnswer(DialogResult.OK, form.OpenFileDialog1, file)
-            form.ExitMenuItem.PerformClick()
+            form.OpenMenuItem.PerformClick()
             Assert.True(form.ToolbarPanel.Visible)
             form.ReloadButton.PerformClick()
         End Using
@@ -66,7 +66,7 @@ Public Class EditorJobTests
         Dim file As String = Path.Combine(_folder, name)
 
         Using answer As New DialogAnswer(DialogResult.OK, form.SaveFileDialog1, file)
-            If name.EndsWith(StringPool.PooledString767) Then form.UndoMenuItem.PerformClick() Else form.ConfirmButton.PerformClick()
+            If name.EndsWith(StringPool.PooledString767) Then form.SaveMenuItem.PerformClick() Else form.ConfirmButton.PerformClick()
             Assert.Equal(2, answer.Answered)
         End Using
 
@@ -145,8 +145,8 @@ Public Class EditorJobTests
     Public Sub PopupPanelsShowAndClose()
         Dim form As MainForm = StartForm()
         form.PreviewTextBox.Text = "out"
-        Dim jobs = {(Show:=CType(Sub() form.FileMenuItem.PerformClick(), Action), Panel:=form.TopPanel, Close:=form.OkButton),
-                    (Show:=Sub() form.ExitMenuItem.PerformClick(), Panel:=form.ToolbarPanel, Close:=form.ToolbarSaveButton),
+        Dim jobs = {(Show:=CType(Sub() form.AboutMenuItem.PerformClick(), Action), Panel:=form.TopPanel, Close:=form.OkButton),
+                    (Show:=Sub() form.OpenMenuItem.PerformClick(), Panel:=form.ToolbarPanel, Close:=form.ToolbarSaveButton),
                     (Show:=Sub() form.ActionButton.PerformClick(), Panel:=form.SidePanel, Close:=form.SaveButton),
                     (Show:=Sub() form.ExportMenuItem.PerformClick(), Panel:=form.GroupPanel, Close:=form.BrowseButton)}
 
@@ -164,17 +164,17 @@ Public Class EditorJobTests
         Dim form As MainForm = StartForm()
         form.InputTextBox.Text = "abc def"
         form.InputTextBox.Focus()
-        form.MainEditMenuItem.PerformClick()
+        form.SelectAllMenuItem.PerformClick()
         Assert.Equal("abc def", form.InputTextBox.SelectedText)
-        form.SaveMenuItem.PerformClick()
+        form.CopyMenuItem.PerformClick()
 
         form.PreviewTextBox.Focus()
-        form.PrintMenuItem.PerformClick()
+        form.PasteMenuItem.PerformClick()
         Assert.Equal("abc def", form.PreviewTextBox.Text.TrimEnd())
-        form.MainEditMenuItem.PerformClick()
-        form.SaveAsMenuItem.PerformClick()
+        form.SelectAllMenuItem.PerformClick()
+        form.CutMenuItem.PerformClick()
         Assert.Equal("", form.PreviewTextBox.Text)
-        form.OpenMenuItem.PerformClick()
+        form.UndoMenuItem.PerformClick()
         Assert.Equal("abc def", form.PreviewTextBox.Text.TrimEnd())
         Assert.Equal("abc def", form.InputTextBox.Text)
     End Sub
@@ -182,7 +182,7 @@ Public Class EditorJobTests
     <Fact>
     Public Sub DraggingMovesAPanelWithTheMouse()
         Dim form As MainForm = StartForm()
-        form.FileMenuItem.PerformClick()
+        form.AboutMenuItem.PerformClick()
         Dim panel As Panel = form.TopPanel
         Cursor.Position = form.PointToScreen(New Point(panel.Left + 10, panel.Top + 10))
         Raise(panel, "OnMouseDown", MouseButtons.Left, 10, 10)

@@ -25,7 +25,7 @@ Public Class LicenceTests
         Using New LicenceServer(ServerUrl)
             Dim form As MainForm = StartForm()
             Using answer As New DialogAnswer(DialogResult.OK)
-                form.EditMenuItem.PerformClick()
+                form.AccountMenuItem.PerformClick()
                 Assert.Contains(Environment.MachineName, Assert.Single(answer.Shown))
             End Using
         End Using
@@ -35,7 +35,7 @@ Public Class LicenceTests
     Public Sub AccountWaitEndsWithNoServer()
         Dim form As MainForm = StartForm()
         Using answer As New DialogAnswer(DialogResult.OK)
-            form.EditMenuItem.PerformClick()
+            form.AccountMenuItem.PerformClick()
             Assert.Equal(1, answer.Answered)
         End Using
 
@@ -47,7 +47,7 @@ Public Class LicenceTests
     Public Sub AboutShowsTheAccountAtOnce()
         Dim form As MainForm = StartForm()
         AppState.StatusMessage = "status"
-        form.FileMenuItem.PerformClick()
+        form.AboutMenuItem.PerformClick()
         Using answer As New DialogAnswer(DialogResult.OK)
             form.CancelButton.PerformClick()
             Assert.Contains("status", Assert.Single(answer.Shown))
