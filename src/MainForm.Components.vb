@@ -25,9 +25,9 @@ Partial Public Class MainForm
 
     Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
 
-    Private WithEvents OtpPanel As Panel
+    Private WithEvents WaitPanel As Panel
 
-    Private WithEvents label6 As Label
+    Private WithEvents WaitLabel As Label
 
     Private WithEvents label8 As Label
 

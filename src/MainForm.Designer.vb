@@ -13,10 +13,10 @@ Partial Public Class MainForm
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InputTextBox As RichTextBox
-    Friend WithEvents PreviewTextBox As RichTextBox
+    Friend WithEvents OutputTextBox As RichTextBox
     Friend WithEvents EditorContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ConvertButton As System.Windows.Forms.Button
-    Friend WithEvents ConfirmButton As Button
+    Friend WithEvents SaveButton As Button
     Friend WithEvents ExportMenuItem As ToolStripMenuItem
     Friend WithEvents ImportMenuItem As ToolStripMenuItem
     Friend WithEvents SettingsMenuItem As ToolStripMenuItem
@@ -31,14 +31,14 @@ Partial Public Class MainForm
     Friend WithEvents InfoTitleLabel As Label
     Friend WithEvents StatusLabel As Label
     Friend WithEvents InfoBrowseButton As Button
-    Friend WithEvents ToolbarPanel As Panel
-    Friend WithEvents ToolbarFirstRadioButton As RadioButton
-    Friend WithEvents ToolbarSecondRadioButton As RadioButton
-    Friend WithEvents ToolbarFooterPanel As Panel
-    Friend WithEvents ToolbarSaveButton As Button
-    Friend WithEvents ReloadButton As Button
-    Friend WithEvents ToolbarContentPanel As Panel
-    Friend WithEvents ToolbarHintLabel As Label
+    Friend WithEvents OpenPanel As Panel
+    Friend WithEvents ReplaceRadioButton As RadioButton
+    Friend WithEvents AppendRadioButton As RadioButton
+    Friend WithEvents OpenFooterPanel As Panel
+    Friend WithEvents OpenCloseButton As Button
+    Friend WithEvents OpenOkButton As Button
+    Friend WithEvents OpenContentPanel As Panel
+    Friend WithEvents OpenHintLabel As Label
     Friend WithEvents MainStatusStrip As StatusStrip
     Friend WithEvents PositionStatusLabel As ToolStripStatusLabel
     Friend WithEvents _languageStatusLabel As ToolStripStatusLabel

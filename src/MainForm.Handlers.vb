@@ -46,31 +46,31 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles SaveMenuItem.Click, ConfirmButton.Click
-        SaveDocument(PreviewTextBox, _exportFolder)
+    Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles SaveMenuItem.Click, SaveButton.Click
+        SaveDocument(OutputTextBox, _exportFolder)
     End Sub
 
     Public Sub ShowFindPanel()
 
-        ToolbarPanel.Left = 200
-        ToolbarPanel.Top = 200
-        ToolbarPanel.Visible = True
-        ToolbarPanel.BringToFront()
+        OpenPanel.Left = 200
+        OpenPanel.Top = 200
+        OpenPanel.Visible = True
+        OpenPanel.BringToFront()
 
     End Sub
     Public Sub OpenDocument(ByRef as_rt As RichTextBox, ByRef sp As String)
-        Dim old As Integer = LeftPanel.Height
+        Dim old As Integer = LoadingPanel.Height
         OpenFileDialog1.Filter = StringPool.PooledString770
         OpenFileDialog1.Title = StringPool.PooledString771
         OpenFileDialog1.FileName = Nothing
         OpenFileDialog1.ShowDialog()
 
-        LeftPanel.BringToFront()
-        BrowseButton.Visible = False
-        LeftPanel.Height = 38 'This is set for hide other commands
+        LoadingPanel.BringToFront()
+        ExportCloseButton.Visible = False
+        LoadingPanel.Height = 38 'This is set for hide other commands
         PositionStatusLabel.Text = StringPool.PooledString772
         TitleLabel.Text = StringPool.PooledString773
-        LeftPanel.Visible = True
+        LoadingPanel.Visible = True
         Application.DoEvents()
         If Not OpenFileDialog1.FileName = StringPool.PooledString36 Then
 
@@ -96,26 +96,26 @@ Partial Public Class MainForm
 
         PositionStatusLabel.Text = StringPool.PooledString775
         TitleLabel.Text = StringPool.PooledString776
-        LeftPanel.Visible = False
-        LeftPanel.Height = old 'reset the height
+        LoadingPanel.Visible = False
+        LoadingPanel.Height = old 'reset the height
 
 
-        BrowseButton.Visible = True
+        ExportCloseButton.Visible = True
 
     End Sub
 
-    Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs) Handles ReloadButton.Click
-        ToolbarPanel.Visible = False
+    Private Sub HandleOpenClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenOkButton.Click
+        OpenPanel.Visible = False
 
-        If ToolbarSecondRadioButton.Checked Then
+        If AppendRadioButton.Checked Then
 
-            LogTextBox.Clear()
-            OpenDocument(LogTextBox, StringPool.PooledString36)
-            If LogTextBox.TextLength = 0 Then Return
+            BufferTextBox.Clear()
+            OpenDocument(BufferTextBox, StringPool.PooledString36)
+            If BufferTextBox.TextLength = 0 Then Return
 
-            LogTextBox.Focus()
-            LogTextBox.SelectAll()
-            LogTextBox.Copy()
+            BufferTextBox.Focus()
+            BufferTextBox.SelectAll()
+            BufferTextBox.Copy()
 
             InputTextBox.SelectionStart = InputTextBox.Text.Length
 
@@ -125,7 +125,7 @@ Partial Public Class MainForm
             InputTextBox.Select(InputTextBox.Text.Length - 1, 1)
             InputTextBox.Paste()
 
-        ElseIf ToolbarFirstRadioButton.Checked Then
+        ElseIf ReplaceRadioButton.Checked Then
 
             OpenDocument(InputTextBox, StringPool.PooledString36)
 
@@ -145,28 +145,28 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles ToolbarSaveButton.Click
+    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenCloseButton.Click
 
 
-        ToolbarPanel.Visible = False
+        OpenPanel.Visible = False
 
 
     End Sub
 
-    Private Sub HandleAboutCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles OkButton.Click
+    Private Sub HandleAboutCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles AboutCloseButton.Click
 
 
-        TopPanel.Visible = False
+        AboutPanel.Visible = False
 
 
     End Sub
 
     Private Sub HandleAboutClick(ByVal s As Object, ByVal e As EventArgs) Handles AboutMenuItem.Click
 
-        TopPanel.Left = 175
-        TopPanel.Top = 200
-        TopPanel.BringToFront()
-        TopPanel.Visible = True
+        AboutPanel.Left = 175
+        AboutPanel.Top = 200
+        AboutPanel.BringToFront()
+        AboutPanel.Visible = True
 
 
     End Sub
@@ -183,40 +183,40 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs) Handles ActionButton.Click
+    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearButton.Click
 
-        SidePanel.Left = 200
-        SidePanel.Top = 200
-        SidePanel.Visible = True
-        SidePanel.BringToFront()
+        ClearPanel.Left = 200
+        ClearPanel.Top = 200
+        ClearPanel.Visible = True
+        ClearPanel.BringToFront()
 
     End Sub
-    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs) Handles ExportButton.Click
+    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs) Handles ClearOkButton.Click
 
-        If (EnableCheckBox.Checked = True) And (ShowCheckBox.Checked = True) Then
+        If (ClearOutputCheckBox.Checked = True) And (ClearInputCheckBox.Checked = True) Then
 
-            PreviewTextBox.Text = StringPool.PooledString36
+            OutputTextBox.Text = StringPool.PooledString36
             InputTextBox.Text = StringPool.PooledString36
 
-        ElseIf EnableCheckBox.Checked = True Then
+        ElseIf ClearOutputCheckBox.Checked = True Then
 
-            PreviewTextBox.Text = StringPool.PooledString36
-            PrintButton.Enabled = False
+            OutputTextBox.Text = StringPool.PooledString36
+            ExportButton.Enabled = False
 
-        ElseIf ShowCheckBox.Checked = True Then
+        ElseIf ClearInputCheckBox.Checked = True Then
 
             InputTextBox.Text = StringPool.PooledString36
 
         End If
 
-        If PreviewTextBox.Text = StringPool.PooledString36 And InputTextBox.Text = StringPool.PooledString36 Then
+        If OutputTextBox.Text = StringPool.PooledString36 And InputTextBox.Text = StringPool.PooledString36 Then
 
             ConvertButton.Enabled = False
-            PrintButton.Enabled = False
+            ExportButton.Enabled = False
 
         End If
 
-        SidePanel.Visible = False
+        ClearPanel.Visible = False
 
     End Sub
     Private Sub HandleTextChanged(s As Object, e As EventArgs) Handles InputTextBox.TextChanged
@@ -246,29 +246,29 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub HandleBoxTextChanged(s As Object, e As EventArgs) Handles InputTextBox.TextChanged, PreviewTextBox.TextChanged
-        ActionButton.Enabled = InputTextBox.TextLength > 0 Or PreviewTextBox.TextLength > 0
-        PrintButton.Enabled = PreviewTextBox.TextLength > 0
+    Private Sub HandleBoxTextChanged(s As Object, e As EventArgs) Handles InputTextBox.TextChanged, OutputTextBox.TextChanged
+        ClearButton.Enabled = InputTextBox.TextLength > 0 Or OutputTextBox.TextLength > 0
+        ExportButton.Enabled = OutputTextBox.TextLength > 0
     End Sub
-    Private Sub HandlePreviewClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearButton.Click
+    Private Sub HandlePreviewClick(ByVal s As Object, ByVal e As EventArgs) Handles ExportOkButton.Click
 
 
         On Error Resume Next
 
-        GroupPanel.Visible = False
+        ExportPanel.Visible = False
 
         Dim appath As String
 
         appath = Path.GetTempPath
 
-        If FirstRadioButton.Checked Then
+        If RtfRadioButton.Checked Then
 
 
             If File.Exists(appath + StringPool.PooledString780) Then
                 File.Delete(appath + StringPool.PooledString780)
             End If
 
-            PreviewTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
+            OutputTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
 
             If Err.Number = 0 Then Process.Start(appath + StringPool.PooledString780)
 
@@ -278,15 +278,15 @@ Partial Public Class MainForm
                 File.Delete(appath + StringPool.PooledString781)
             End If
 
-            LogTextBox.Text = StringPool.PooledString782 & PreviewTextBox.Text & StringPool.PooledString783
+            BufferTextBox.Text = StringPool.PooledString782 & OutputTextBox.Text & StringPool.PooledString783
 
             _fileStream = New FileStream(appath + StringPool.PooledString781, FileMode.OpenOrCreate, FileAccess.Write)
 
             Dim sw As StreamWriter = New StreamWriter(_fileStream)
 
-            LogTextBox.Text = LogTextBox.Text.Replace(StringPool.PooledString454, StringPool.PooledString784)
+            BufferTextBox.Text = BufferTextBox.Text.Replace(StringPool.PooledString454, StringPool.PooledString784)
 
-            sw.Write(LogTextBox.Text)
+            sw.Write(BufferTextBox.Text)
 
             sw.Close()
             _fileStream.Close()
@@ -296,14 +296,14 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs) Handles PrintButton.Click, ExportMenuItem.Click
+    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs) Handles ExportButton.Click, ExportMenuItem.Click
 
 
-        GroupPanel.Left = 177
-        GroupPanel.Top = 249
-        PreviewTextBox.Focus()
-        GroupPanel.Visible = True
-        GroupPanel.BringToFront()
+        ExportPanel.Left = 177
+        ExportPanel.Top = 249
+        OutputTextBox.Focus()
+        ExportPanel.Visible = True
+        ExportPanel.BringToFront()
 
 
     End Sub
@@ -316,7 +316,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Function FocusedTextBox() As RichTextBox
-        Return If(PreviewTextBox.Focused, PreviewTextBox, InputTextBox)
+        Return If(OutputTextBox.Focused, OutputTextBox, InputTextBox)
     End Function
     Private Sub HandleUndoClick(s As Object, e As EventArgs) Handles UndoMenuItem.Click
         FocusedTextBox().Undo()
@@ -334,22 +334,22 @@ Partial Public Class MainForm
         FocusedTextBox().SelectAll()
     End Sub
 
-    Private Sub HandlePanelMouseDown(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseDown, TopPanel.MouseDown, SidePanel.MouseDown, GroupPanel.MouseDown, LeftPanel.MouseDown
+    Private Sub HandlePanelMouseDown(s As Object, e As MouseEventArgs) Handles OpenPanel.MouseDown, AboutPanel.MouseDown, ClearPanel.MouseDown, ExportPanel.MouseDown, LoadingPanel.MouseDown
         PanelDragger.SetMouseOffset(e, CType(s, Panel))
     End Sub
-    Private Sub HandlePanelMouseMove(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseMove, TopPanel.MouseMove, SidePanel.MouseMove, GroupPanel.MouseMove, LeftPanel.MouseMove
+    Private Sub HandlePanelMouseMove(s As Object, e As MouseEventArgs) Handles OpenPanel.MouseMove, AboutPanel.MouseMove, ClearPanel.MouseMove, ExportPanel.MouseMove, LoadingPanel.MouseMove
         If e.Button = MouseButtons.Left Then PanelDragger.MovePanel(e, CType(s, Panel), Me)
     End Sub
-    Private Sub HandlePanelMouseUp(s As Object, e As MouseEventArgs) Handles ToolbarPanel.MouseUp, TopPanel.MouseUp, SidePanel.MouseUp, GroupPanel.MouseUp, LeftPanel.MouseUp
+    Private Sub HandlePanelMouseUp(s As Object, e As MouseEventArgs) Handles OpenPanel.MouseUp, AboutPanel.MouseUp, ClearPanel.MouseUp, ExportPanel.MouseUp, LoadingPanel.MouseUp
         PanelDragger.ClearMouseOffset(e, CType(s, Panel))
     End Sub
 
-    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs) Handles BrowseButton.Click
-        GroupPanel.Visible = False
+    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs) Handles ExportCloseButton.Click
+        ExportPanel.Visible = False
     End Sub
 
-    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs) Handles SaveButton.Click
-        SidePanel.Visible = False
+    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs) Handles ClearCloseButton.Click
+        ClearPanel.Visible = False
     End Sub
 
     Private Sub ConfirmClose(s As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -365,20 +365,20 @@ Partial Public Class MainForm
     Private Sub HandleSaveClick(s As Object, e As EventArgs) Handles AccountMenuItem.Click
         ShowLoadingAndWait()
     End Sub
-    Private Sub HandleLoadClick(s As Object, e As EventArgs) Handles CancelButton.Click
+    Private Sub HandleLoadClick(s As Object, e As EventArgs) Handles AccountInfoButton.Click
         ShowAccountInfo()
     End Sub
 
     Private Sub ShowLoadingAndWait()
         If _lastError.Equals(StringPool.PooledString36) Then
-            Label6.Text = StringPool.PooledString787
-            OtpPanel.BringToFront()
-            OtpPanel.Show()
+            WaitLabel.Text = StringPool.PooledString787
+            WaitPanel.BringToFront()
+            WaitPanel.Show()
             While _lastError = StringPool.PooledString36
                 System.Windows.Forms.Application.DoEvents()
             End While
         End If
-        OtpPanel.Hide()
+        WaitPanel.Hide()
         SessionHelper.ShowForm(j.ChildForms.AccountForm())
     End Sub
     Private Sub ShowAccountInfo()

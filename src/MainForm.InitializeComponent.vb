@@ -22,9 +22,9 @@ Partial Public Class MainForm
         Me.InputTextBox = New System.Windows.Forms.RichTextBox()
         Me.ConvertButton = New System.Windows.Forms.Button()
         Me.TableLayoutPanel4 = New System.Windows.Forms.TableLayoutPanel()
-        Me.ConfirmButton = New System.Windows.Forms.Button()
-        Me.PreviewTextBox = New System.Windows.Forms.RichTextBox()
-        Me.LogTextBox = New System.Windows.Forms.RichTextBox()
+        Me.SaveButton = New System.Windows.Forms.Button()
+        Me.OutputTextBox = New System.Windows.Forms.RichTextBox()
+        Me.BufferTextBox = New System.Windows.Forms.RichTextBox()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me._components)
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
@@ -59,59 +59,59 @@ Partial Public Class MainForm
         Me.InfoTitleLabel = New System.Windows.Forms.Label()
         Me.StatusLabel = New System.Windows.Forms.Label()
         Me.InfoBrowseButton = New System.Windows.Forms.Button()
-        Me.ToolbarPanel = New System.Windows.Forms.Panel()
-        Me.ToolbarFirstRadioButton = New System.Windows.Forms.RadioButton()
-        Me.ToolbarSecondRadioButton = New System.Windows.Forms.RadioButton()
-        Me.ToolbarFooterPanel = New System.Windows.Forms.Panel()
-        Me.ToolbarSaveButton = New System.Windows.Forms.Button()
-        Me.ReloadButton = New System.Windows.Forms.Button()
-        Me.ToolbarContentPanel = New System.Windows.Forms.Panel()
-        Me.ToolbarHintLabel = New System.Windows.Forms.Label()
+        Me.OpenPanel = New System.Windows.Forms.Panel()
+        Me.ReplaceRadioButton = New System.Windows.Forms.RadioButton()
+        Me.AppendRadioButton = New System.Windows.Forms.RadioButton()
+        Me.OpenFooterPanel = New System.Windows.Forms.Panel()
+        Me.OpenCloseButton = New System.Windows.Forms.Button()
+        Me.OpenOkButton = New System.Windows.Forms.Button()
+        Me.OpenContentPanel = New System.Windows.Forms.Panel()
+        Me.OpenHintLabel = New System.Windows.Forms.Label()
         Me.MainStatusStrip = New System.Windows.Forms.StatusStrip()
         Me.PositionStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelOne = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelTwo = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelFour = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusLabelThree = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.TopPanel = New System.Windows.Forms.Panel()
+        Me.AboutPanel = New System.Windows.Forms.Panel()
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
-        Me.OkButton = New System.Windows.Forms.Button()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.AboutCloseButton = New System.Windows.Forms.Button()
+        Me.AccountInfoButton = New System.Windows.Forms.Button()
         Me.ContentPanel = New System.Windows.Forms.Panel()
         Me.NoteLabel = New System.Windows.Forms.Label()
-        Me.LeftPanel = New System.Windows.Forms.Panel()
+        Me.LoadingPanel = New System.Windows.Forms.Panel()
         Me.HintLabel = New System.Windows.Forms.Label()
         Me.RightPanel = New System.Windows.Forms.Panel()
         Me.ApplyButton = New System.Windows.Forms.Button()
         Me.ResetButton = New System.Windows.Forms.Button()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.FooterLabel = New System.Windows.Forms.Label()
-        Me.ActionButton = New System.Windows.Forms.Button()
-        Me.PrintButton = New System.Windows.Forms.Button()
-        Me.SidePanel = New System.Windows.Forms.Panel()
-        Me.EnableCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ShowCheckBox = New System.Windows.Forms.CheckBox()
-        Me.InnerPanel = New System.Windows.Forms.Panel()
-        Me.SaveButton = New System.Windows.Forms.Button()
+        Me.ClearButton = New System.Windows.Forms.Button()
         Me.ExportButton = New System.Windows.Forms.Button()
+        Me.ClearPanel = New System.Windows.Forms.Panel()
+        Me.ClearOutputCheckBox = New System.Windows.Forms.CheckBox()
+        Me.ClearInputCheckBox = New System.Windows.Forms.CheckBox()
+        Me.InnerPanel = New System.Windows.Forms.Panel()
+        Me.ClearCloseButton = New System.Windows.Forms.Button()
+        Me.ClearOkButton = New System.Windows.Forms.Button()
         Me.DividerPanel = New System.Windows.Forms.Panel()
         Me.ErrorLabel = New System.Windows.Forms.Label()
-        Me.GroupPanel = New System.Windows.Forms.Panel()
-        Me.FirstRadioButton = New System.Windows.Forms.RadioButton()
+        Me.ExportPanel = New System.Windows.Forms.Panel()
+        Me.RtfRadioButton = New System.Windows.Forms.RadioButton()
         Me.RadioPanel = New System.Windows.Forms.Panel()
-        Me.BrowseButton = New System.Windows.Forms.Button()
-        Me.ClearButton = New System.Windows.Forms.Button()
+        Me.ExportCloseButton = New System.Windows.Forms.Button()
+        Me.ExportOkButton = New System.Windows.Forms.Button()
         Me.ButtonPanel = New System.Windows.Forms.Panel()
         Me.CaptionLabel = New System.Windows.Forms.Label()
-        Me.SecondRadioButton = New System.Windows.Forms.RadioButton()
-        Me.OptionsPanel = New System.Windows.Forms.Panel()
+        Me.HtmlRadioButton = New System.Windows.Forms.RadioButton()
+        Me.MenuPanel = New System.Windows.Forms.Panel()
         Me.StatusPanel = New System.Windows.Forms.Panel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Panel8 = New System.Windows.Forms.Panel()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
-        Me.OtpPanel = New System.Windows.Forms.Panel()
-        Me.Label6 = New System.Windows.Forms.Label()
+        Me.WaitPanel = New System.Windows.Forms.Panel()
+        Me.WaitLabel = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.EditorContextMenu.SuspendLayout()
         CType(Me.MainSplitContainer, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -122,18 +122,18 @@ Partial Public Class MainForm
         Me.TableLayoutPanel4.SuspendLayout()
         Me.MainMenuBar.SuspendLayout()
         Me.InfoPanel.SuspendLayout()
-        Me.ToolbarPanel.SuspendLayout()
+        Me.OpenPanel.SuspendLayout()
         Me.MainStatusStrip.SuspendLayout()
-        Me.TopPanel.SuspendLayout()
-        Me.LeftPanel.SuspendLayout()
-        Me.SidePanel.SuspendLayout()
-        Me.GroupPanel.SuspendLayout()
-        Me.OptionsPanel.SuspendLayout()
+        Me.AboutPanel.SuspendLayout()
+        Me.LoadingPanel.SuspendLayout()
+        Me.ClearPanel.SuspendLayout()
+        Me.ExportPanel.SuspendLayout()
+        Me.MenuPanel.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Panel8.SuspendLayout()
         Me.TableLayoutPanel2.SuspendLayout()
-        Me.OtpPanel.SuspendLayout()
+        Me.WaitPanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'EditorContextMenu
@@ -189,7 +189,7 @@ Partial Public Class MainForm
         '
         Me.MainSplitContainer.Panel2.BackColor = System.Drawing.Color.WhiteSmoke
         Me.MainSplitContainer.Panel2.Controls.Add(Me.TableLayoutPanel4)
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.LogTextBox)
+        Me.MainSplitContainer.Panel2.Controls.Add(Me.BufferTextBox)
         Me.MainSplitContainer.Panel2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.MainSplitContainer.Size = New System.Drawing.Size(869, 584)
         Me.MainSplitContainer.SplitterDistance = 423
@@ -247,8 +247,8 @@ Partial Public Class MainForm
         '
         Me.TableLayoutPanel4.ColumnCount = 1
         Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel4.Controls.Add(Me.ConfirmButton, 0, 1)
-        Me.TableLayoutPanel4.Controls.Add(Me.PreviewTextBox, 0, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.SaveButton, 0, 1)
+        Me.TableLayoutPanel4.Controls.Add(Me.OutputTextBox, 0, 0)
         Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel4.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel4.Name = StringPool.PooledString162()
@@ -258,44 +258,44 @@ Partial Public Class MainForm
         Me.TableLayoutPanel4.Size = New System.Drawing.Size(441, 584)
         Me.TableLayoutPanel4.TabIndex = 32
         '
-        'ConfirmButton
+        'SaveButton
         '
-        Me.ConfirmButton.AutoSize = True
-        Me.ConfirmButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ConfirmButton.FlatAppearance.BorderColor = System.Drawing.Color.White
-        Me.ConfirmButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
-        Me.ConfirmButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.ConfirmButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConfirmButton.ForeColor = System.Drawing.Color.Maroon
-        Me.ConfirmButton.Location = New System.Drawing.Point(3, 552)
-        Me.ConfirmButton.Name = StringPool.PooledString163()
-        Me.ConfirmButton.Size = New System.Drawing.Size(435, 29)
-        Me.ConfirmButton.TabIndex = 31
-        Me.ConfirmButton.Text = StringPool.PooledString164()
-        Me.ConfirmButton.UseVisualStyleBackColor = True
+        Me.SaveButton.AutoSize = True
+        Me.SaveButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SaveButton.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.SaveButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
+        Me.SaveButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.SaveButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SaveButton.ForeColor = System.Drawing.Color.Maroon
+        Me.SaveButton.Location = New System.Drawing.Point(3, 552)
+        Me.SaveButton.Name = StringPool.PooledString163()
+        Me.SaveButton.Size = New System.Drawing.Size(435, 29)
+        Me.SaveButton.TabIndex = 31
+        Me.SaveButton.Text = StringPool.PooledString164()
+        Me.SaveButton.UseVisualStyleBackColor = True
         '
-        'PreviewTextBox
+        'OutputTextBox
         '
-        Me.PreviewTextBox.BackColor = System.Drawing.Color.White
-        Me.PreviewTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PreviewTextBox.ContextMenuStrip = Me.EditorContextMenu
-        Me.PreviewTextBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PreviewTextBox.Font = New System.Drawing.Font(StringPool.PooledString157(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviewTextBox.Location = New System.Drawing.Point(3, 3)
-        Me.PreviewTextBox.Name = StringPool.PooledString165()
-        Me.PreviewTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
-        Me.PreviewTextBox.Size = New System.Drawing.Size(435, 543)
-        Me.PreviewTextBox.TabIndex = 0
-        Me.PreviewTextBox.Text = StringPool.PooledString36()
+        Me.OutputTextBox.BackColor = System.Drawing.Color.White
+        Me.OutputTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OutputTextBox.ContextMenuStrip = Me.EditorContextMenu
+        Me.OutputTextBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OutputTextBox.Font = New System.Drawing.Font(StringPool.PooledString157(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OutputTextBox.Location = New System.Drawing.Point(3, 3)
+        Me.OutputTextBox.Name = StringPool.PooledString165()
+        Me.OutputTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.OutputTextBox.Size = New System.Drawing.Size(435, 543)
+        Me.OutputTextBox.TabIndex = 0
+        Me.OutputTextBox.Text = StringPool.PooledString36()
         '
-        'LogTextBox
+        'BufferTextBox
         '
-        Me.LogTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.LogTextBox.Location = New System.Drawing.Point(136, 39)
-        Me.LogTextBox.Name = StringPool.PooledString166()
-        Me.LogTextBox.Size = New System.Drawing.Size(228, 131)
-        Me.LogTextBox.TabIndex = 34
-        Me.LogTextBox.Text = StringPool.PooledString36()
+        Me.BufferTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BufferTextBox.Location = New System.Drawing.Point(136, 39)
+        Me.BufferTextBox.Name = StringPool.PooledString166()
+        Me.BufferTextBox.Size = New System.Drawing.Size(228, 131)
+        Me.BufferTextBox.TabIndex = 34
+        Me.BufferTextBox.Text = StringPool.PooledString36()
         '
         'ImageList1
         '
@@ -551,99 +551,99 @@ Partial Public Class MainForm
         Me.InfoBrowseButton.Text = StringPool.PooledString207()
         Me.InfoBrowseButton.UseVisualStyleBackColor = True
         '
-        'ToolbarPanel
+        'OpenPanel
         '
-        Me.ToolbarPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ToolbarPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarFirstRadioButton)
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarSecondRadioButton)
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarFooterPanel)
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarSaveButton)
-        Me.ToolbarPanel.Controls.Add(Me.ReloadButton)
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarContentPanel)
-        Me.ToolbarPanel.Controls.Add(Me.ToolbarHintLabel)
-        Me.ToolbarPanel.Location = New System.Drawing.Point(271, 353)
-        Me.ToolbarPanel.Name = StringPool.PooledString208()
-        Me.ToolbarPanel.Size = New System.Drawing.Size(295, 153)
-        Me.ToolbarPanel.TabIndex = 46
-        Me.ToolbarPanel.Visible = False
+        Me.OpenPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.OpenPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OpenPanel.Controls.Add(Me.ReplaceRadioButton)
+        Me.OpenPanel.Controls.Add(Me.AppendRadioButton)
+        Me.OpenPanel.Controls.Add(Me.OpenFooterPanel)
+        Me.OpenPanel.Controls.Add(Me.OpenCloseButton)
+        Me.OpenPanel.Controls.Add(Me.OpenOkButton)
+        Me.OpenPanel.Controls.Add(Me.OpenContentPanel)
+        Me.OpenPanel.Controls.Add(Me.OpenHintLabel)
+        Me.OpenPanel.Location = New System.Drawing.Point(271, 353)
+        Me.OpenPanel.Name = StringPool.PooledString208()
+        Me.OpenPanel.Size = New System.Drawing.Size(295, 153)
+        Me.OpenPanel.TabIndex = 46
+        Me.OpenPanel.Visible = False
         '
-        'ToolbarFirstRadioButton
+        'ReplaceRadioButton
         '
-        Me.ToolbarFirstRadioButton.AutoSize = True
-        Me.ToolbarFirstRadioButton.Checked = True
-        Me.ToolbarFirstRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolbarFirstRadioButton.ForeColor = System.Drawing.Color.Indigo
-        Me.ToolbarFirstRadioButton.Location = New System.Drawing.Point(32, 82)
-        Me.ToolbarFirstRadioButton.Name = StringPool.PooledString209()
-        Me.ToolbarFirstRadioButton.Size = New System.Drawing.Size(138, 22)
-        Me.ToolbarFirstRadioButton.TabIndex = 33
-        Me.ToolbarFirstRadioButton.TabStop = True
-        Me.ToolbarFirstRadioButton.Text = StringPool.PooledString210()
-        Me.ToolbarFirstRadioButton.UseVisualStyleBackColor = True
+        Me.ReplaceRadioButton.AutoSize = True
+        Me.ReplaceRadioButton.Checked = True
+        Me.ReplaceRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ReplaceRadioButton.ForeColor = System.Drawing.Color.Indigo
+        Me.ReplaceRadioButton.Location = New System.Drawing.Point(32, 82)
+        Me.ReplaceRadioButton.Name = StringPool.PooledString209()
+        Me.ReplaceRadioButton.Size = New System.Drawing.Size(138, 22)
+        Me.ReplaceRadioButton.TabIndex = 33
+        Me.ReplaceRadioButton.TabStop = True
+        Me.ReplaceRadioButton.Text = StringPool.PooledString210()
+        Me.ReplaceRadioButton.UseVisualStyleBackColor = True
         '
-        'ToolbarSecondRadioButton
+        'AppendRadioButton
         '
-        Me.ToolbarSecondRadioButton.AutoSize = True
-        Me.ToolbarSecondRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolbarSecondRadioButton.ForeColor = System.Drawing.Color.Indigo
-        Me.ToolbarSecondRadioButton.Location = New System.Drawing.Point(32, 53)
-        Me.ToolbarSecondRadioButton.Name = StringPool.PooledString211()
-        Me.ToolbarSecondRadioButton.Size = New System.Drawing.Size(98, 22)
-        Me.ToolbarSecondRadioButton.TabIndex = 32
-        Me.ToolbarSecondRadioButton.Text = StringPool.PooledString212()
-        Me.ToolbarSecondRadioButton.UseVisualStyleBackColor = True
+        Me.AppendRadioButton.AutoSize = True
+        Me.AppendRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AppendRadioButton.ForeColor = System.Drawing.Color.Indigo
+        Me.AppendRadioButton.Location = New System.Drawing.Point(32, 53)
+        Me.AppendRadioButton.Name = StringPool.PooledString211()
+        Me.AppendRadioButton.Size = New System.Drawing.Size(98, 22)
+        Me.AppendRadioButton.TabIndex = 32
+        Me.AppendRadioButton.Text = StringPool.PooledString212()
+        Me.AppendRadioButton.UseVisualStyleBackColor = True
         '
-        'ToolbarFooterPanel
+        'OpenFooterPanel
         '
-        Me.ToolbarFooterPanel.BackColor = System.Drawing.Color.Lavender
-        Me.ToolbarFooterPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ToolbarFooterPanel.Location = New System.Drawing.Point(26, 113)
-        Me.ToolbarFooterPanel.Name = StringPool.PooledString213()
-        Me.ToolbarFooterPanel.Size = New System.Drawing.Size(247, 1)
-        Me.ToolbarFooterPanel.TabIndex = 31
+        Me.OpenFooterPanel.BackColor = System.Drawing.Color.Lavender
+        Me.OpenFooterPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OpenFooterPanel.Location = New System.Drawing.Point(26, 113)
+        Me.OpenFooterPanel.Name = StringPool.PooledString213()
+        Me.OpenFooterPanel.Size = New System.Drawing.Size(247, 1)
+        Me.OpenFooterPanel.TabIndex = 31
         '
-        'ToolbarSaveButton
+        'OpenCloseButton
         '
-        Me.ToolbarSaveButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolbarSaveButton.ForeColor = System.Drawing.Color.Maroon
-        Me.ToolbarSaveButton.Location = New System.Drawing.Point(145, 123)
-        Me.ToolbarSaveButton.Name = StringPool.PooledString215()
-        Me.ToolbarSaveButton.Size = New System.Drawing.Size(50, 22)
-        Me.ToolbarSaveButton.TabIndex = 30
-        Me.ToolbarSaveButton.Text = StringPool.PooledString216()
-        Me.ToolbarSaveButton.UseVisualStyleBackColor = True
+        Me.OpenCloseButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OpenCloseButton.ForeColor = System.Drawing.Color.Maroon
+        Me.OpenCloseButton.Location = New System.Drawing.Point(145, 123)
+        Me.OpenCloseButton.Name = StringPool.PooledString215()
+        Me.OpenCloseButton.Size = New System.Drawing.Size(50, 22)
+        Me.OpenCloseButton.TabIndex = 30
+        Me.OpenCloseButton.Text = StringPool.PooledString216()
+        Me.OpenCloseButton.UseVisualStyleBackColor = True
         '
-        'ReloadButton
+        'OpenOkButton
         '
-        Me.ReloadButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReloadButton.ForeColor = System.Drawing.Color.Maroon
-        Me.ReloadButton.Location = New System.Drawing.Point(82, 123)
-        Me.ReloadButton.Name = StringPool.PooledString217()
-        Me.ReloadButton.Size = New System.Drawing.Size(61, 22)
-        Me.ReloadButton.TabIndex = 29
-        Me.ReloadButton.Text = StringPool.PooledString218()
-        Me.ReloadButton.UseVisualStyleBackColor = True
+        Me.OpenOkButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OpenOkButton.ForeColor = System.Drawing.Color.Maroon
+        Me.OpenOkButton.Location = New System.Drawing.Point(82, 123)
+        Me.OpenOkButton.Name = StringPool.PooledString217()
+        Me.OpenOkButton.Size = New System.Drawing.Size(61, 22)
+        Me.OpenOkButton.TabIndex = 29
+        Me.OpenOkButton.Text = StringPool.PooledString218()
+        Me.OpenOkButton.UseVisualStyleBackColor = True
         '
-        'ToolbarContentPanel
+        'OpenContentPanel
         '
-        Me.ToolbarContentPanel.BackColor = System.Drawing.Color.Lavender
-        Me.ToolbarContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ToolbarContentPanel.Location = New System.Drawing.Point(30, 36)
-        Me.ToolbarContentPanel.Name = StringPool.PooledString219()
-        Me.ToolbarContentPanel.Size = New System.Drawing.Size(247, 1)
-        Me.ToolbarContentPanel.TabIndex = 5
+        Me.OpenContentPanel.BackColor = System.Drawing.Color.Lavender
+        Me.OpenContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OpenContentPanel.Location = New System.Drawing.Point(30, 36)
+        Me.OpenContentPanel.Name = StringPool.PooledString219()
+        Me.OpenContentPanel.Size = New System.Drawing.Size(247, 1)
+        Me.OpenContentPanel.TabIndex = 5
         '
-        'ToolbarHintLabel
+        'OpenHintLabel
         '
-        Me.ToolbarHintLabel.AutoSize = True
-        Me.ToolbarHintLabel.Font = New System.Drawing.Font(StringPool.PooledString159(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolbarHintLabel.ForeColor = System.Drawing.Color.Maroon
-        Me.ToolbarHintLabel.Location = New System.Drawing.Point(29, 7)
-        Me.ToolbarHintLabel.Name = StringPool.PooledString220()
-        Me.ToolbarHintLabel.Size = New System.Drawing.Size(176, 27)
-        Me.ToolbarHintLabel.TabIndex = 4
-        Me.ToolbarHintLabel.Text = StringPool.PooledString221()
+        Me.OpenHintLabel.AutoSize = True
+        Me.OpenHintLabel.Font = New System.Drawing.Font(StringPool.PooledString159(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OpenHintLabel.ForeColor = System.Drawing.Color.Maroon
+        Me.OpenHintLabel.Location = New System.Drawing.Point(29, 7)
+        Me.OpenHintLabel.Name = StringPool.PooledString220()
+        Me.OpenHintLabel.Size = New System.Drawing.Size(176, 27)
+        Me.OpenHintLabel.TabIndex = 4
+        Me.OpenHintLabel.Text = StringPool.PooledString221()
         '
         'MainStatusStrip
         '
@@ -714,21 +714,21 @@ Partial Public Class MainForm
         Me.StatusLabelThree.Text = StringPool.PooledString232()
         Me.StatusLabelThree.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'TopPanel
+        'AboutPanel
         '
-        Me.TopPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.TopPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TopPanel.Controls.Add(Me.TitleLabel)
-        Me.TopPanel.Controls.Add(Me.HeaderPanel)
-        Me.TopPanel.Controls.Add(Me.OkButton)
-        Me.TopPanel.Controls.Add(Me.CancelButton)
-        Me.TopPanel.Controls.Add(Me.ContentPanel)
-        Me.TopPanel.Controls.Add(Me.NoteLabel)
-        Me.TopPanel.Location = New System.Drawing.Point(254, 347)
-        Me.TopPanel.Name = StringPool.PooledString233()
-        Me.TopPanel.Size = New System.Drawing.Size(372, 164)
-        Me.TopPanel.TabIndex = 48
-        Me.TopPanel.Visible = False
+        Me.AboutPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.AboutPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AboutPanel.Controls.Add(Me.TitleLabel)
+        Me.AboutPanel.Controls.Add(Me.HeaderPanel)
+        Me.AboutPanel.Controls.Add(Me.AboutCloseButton)
+        Me.AboutPanel.Controls.Add(Me.AccountInfoButton)
+        Me.AboutPanel.Controls.Add(Me.ContentPanel)
+        Me.AboutPanel.Controls.Add(Me.NoteLabel)
+        Me.AboutPanel.Location = New System.Drawing.Point(254, 347)
+        Me.AboutPanel.Name = StringPool.PooledString233()
+        Me.AboutPanel.Size = New System.Drawing.Size(372, 164)
+        Me.AboutPanel.TabIndex = 48
+        Me.AboutPanel.Visible = False
         '
         'TitleLabel
         '
@@ -749,27 +749,27 @@ Partial Public Class MainForm
         Me.HeaderPanel.Size = New System.Drawing.Size(312, 1)
         Me.HeaderPanel.TabIndex = 31
         '
-        'OkButton
+        'AboutCloseButton
         '
-        Me.OkButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OkButton.ForeColor = System.Drawing.Color.Maroon
-        Me.OkButton.Location = New System.Drawing.Point(191, 132)
-        Me.OkButton.Name = StringPool.PooledString237()
-        Me.OkButton.Size = New System.Drawing.Size(50, 22)
-        Me.OkButton.TabIndex = 30
-        Me.OkButton.Text = StringPool.PooledString238()
-        Me.OkButton.UseVisualStyleBackColor = True
+        Me.AboutCloseButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AboutCloseButton.ForeColor = System.Drawing.Color.Maroon
+        Me.AboutCloseButton.Location = New System.Drawing.Point(191, 132)
+        Me.AboutCloseButton.Name = StringPool.PooledString237()
+        Me.AboutCloseButton.Size = New System.Drawing.Size(50, 22)
+        Me.AboutCloseButton.TabIndex = 30
+        Me.AboutCloseButton.Text = StringPool.PooledString238()
+        Me.AboutCloseButton.UseVisualStyleBackColor = True
         '
-        'CancelButton
+        'AccountInfoButton
         '
-        Me.CancelButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.ForeColor = System.Drawing.Color.Maroon
-        Me.CancelButton.Location = New System.Drawing.Point(128, 132)
-        Me.CancelButton.Name = StringPool.PooledString239()
-        Me.CancelButton.Size = New System.Drawing.Size(61, 22)
-        Me.CancelButton.TabIndex = 29
-        Me.CancelButton.Text = StringPool.PooledString240()
-        Me.CancelButton.UseVisualStyleBackColor = True
+        Me.AccountInfoButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountInfoButton.ForeColor = System.Drawing.Color.Maroon
+        Me.AccountInfoButton.Location = New System.Drawing.Point(128, 132)
+        Me.AccountInfoButton.Name = StringPool.PooledString239()
+        Me.AccountInfoButton.Size = New System.Drawing.Size(61, 22)
+        Me.AccountInfoButton.TabIndex = 29
+        Me.AccountInfoButton.Text = StringPool.PooledString240()
+        Me.AccountInfoButton.UseVisualStyleBackColor = True
         '
         'ContentPanel
         '
@@ -791,21 +791,21 @@ Partial Public Class MainForm
         Me.NoteLabel.TabIndex = 4
         Me.NoteLabel.Text = StringPool.PooledString243()
         '
-        'LeftPanel
+        'LoadingPanel
         '
-        Me.LeftPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.LeftPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LeftPanel.Controls.Add(Me.HintLabel)
-        Me.LeftPanel.Controls.Add(Me.RightPanel)
-        Me.LeftPanel.Controls.Add(Me.ApplyButton)
-        Me.LeftPanel.Controls.Add(Me.ResetButton)
-        Me.LeftPanel.Controls.Add(Me.FooterPanel)
-        Me.LeftPanel.Controls.Add(Me.FooterLabel)
-        Me.LeftPanel.Location = New System.Drawing.Point(274, 362)
-        Me.LeftPanel.Name = StringPool.PooledString244()
-        Me.LeftPanel.Size = New System.Drawing.Size(289, 135)
-        Me.LeftPanel.TabIndex = 49
-        Me.LeftPanel.Visible = False
+        Me.LoadingPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.LoadingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LoadingPanel.Controls.Add(Me.HintLabel)
+        Me.LoadingPanel.Controls.Add(Me.RightPanel)
+        Me.LoadingPanel.Controls.Add(Me.ApplyButton)
+        Me.LoadingPanel.Controls.Add(Me.ResetButton)
+        Me.LoadingPanel.Controls.Add(Me.FooterPanel)
+        Me.LoadingPanel.Controls.Add(Me.FooterLabel)
+        Me.LoadingPanel.Location = New System.Drawing.Point(274, 362)
+        Me.LoadingPanel.Name = StringPool.PooledString244()
+        Me.LoadingPanel.Size = New System.Drawing.Size(289, 135)
+        Me.LoadingPanel.TabIndex = 49
+        Me.LoadingPanel.Visible = False
         '
         'HintLabel
         '
@@ -869,74 +869,74 @@ Partial Public Class MainForm
         Me.FooterLabel.TabIndex = 4
         Me.FooterLabel.Text = StringPool.PooledString251()
         '
-        'ActionButton
+        'ClearButton
         '
-        Me.ActionButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ActionButton.Enabled = False
-        Me.ActionButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ActionButton.ForeColor = System.Drawing.Color.Navy
-        Me.ActionButton.Location = New System.Drawing.Point(429, 3)
-        Me.ActionButton.Name = StringPool.PooledString252()
-        Me.ActionButton.Size = New System.Drawing.Size(219, 28)
-        Me.ActionButton.TabIndex = 50
-        Me.ActionButton.Text = StringPool.PooledString253()
-        Me.ActionButton.UseVisualStyleBackColor = True
+        Me.ClearButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ClearButton.Enabled = False
+        Me.ClearButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearButton.ForeColor = System.Drawing.Color.Navy
+        Me.ClearButton.Location = New System.Drawing.Point(429, 3)
+        Me.ClearButton.Name = StringPool.PooledString252()
+        Me.ClearButton.Size = New System.Drawing.Size(219, 28)
+        Me.ClearButton.TabIndex = 50
+        Me.ClearButton.Text = StringPool.PooledString253()
+        Me.ClearButton.UseVisualStyleBackColor = True
         '
-        'PrintButton
+        'ExportButton
         '
-        Me.PrintButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PrintButton.Enabled = False
-        Me.PrintButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.ForeColor = System.Drawing.Color.DarkRed
-        Me.PrintButton.Location = New System.Drawing.Point(654, 3)
-        Me.PrintButton.Name = StringPool.PooledString254()
-        Me.PrintButton.Size = New System.Drawing.Size(212, 28)
-        Me.PrintButton.TabIndex = 52
-        Me.PrintButton.Text = StringPool.PooledString255()
-        Me.PrintButton.UseVisualStyleBackColor = True
+        Me.ExportButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ExportButton.Enabled = False
+        Me.ExportButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExportButton.ForeColor = System.Drawing.Color.DarkRed
+        Me.ExportButton.Location = New System.Drawing.Point(654, 3)
+        Me.ExportButton.Name = StringPool.PooledString254()
+        Me.ExportButton.Size = New System.Drawing.Size(212, 28)
+        Me.ExportButton.TabIndex = 52
+        Me.ExportButton.Text = StringPool.PooledString255()
+        Me.ExportButton.UseVisualStyleBackColor = True
         '
-        'SidePanel
+        'ClearPanel
         '
-        Me.SidePanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.SidePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SidePanel.Controls.Add(Me.EnableCheckBox)
-        Me.SidePanel.Controls.Add(Me.ShowCheckBox)
-        Me.SidePanel.Controls.Add(Me.InnerPanel)
-        Me.SidePanel.Controls.Add(Me.SaveButton)
-        Me.SidePanel.Controls.Add(Me.ExportButton)
-        Me.SidePanel.Controls.Add(Me.DividerPanel)
-        Me.SidePanel.Controls.Add(Me.ErrorLabel)
-        Me.SidePanel.Location = New System.Drawing.Point(274, 433)
-        Me.SidePanel.Name = StringPool.PooledString256()
-        Me.SidePanel.Size = New System.Drawing.Size(289, 145)
-        Me.SidePanel.TabIndex = 54
-        Me.SidePanel.Visible = False
+        Me.ClearPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClearPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ClearPanel.Controls.Add(Me.ClearOutputCheckBox)
+        Me.ClearPanel.Controls.Add(Me.ClearInputCheckBox)
+        Me.ClearPanel.Controls.Add(Me.InnerPanel)
+        Me.ClearPanel.Controls.Add(Me.ClearCloseButton)
+        Me.ClearPanel.Controls.Add(Me.ClearOkButton)
+        Me.ClearPanel.Controls.Add(Me.DividerPanel)
+        Me.ClearPanel.Controls.Add(Me.ErrorLabel)
+        Me.ClearPanel.Location = New System.Drawing.Point(274, 433)
+        Me.ClearPanel.Name = StringPool.PooledString256()
+        Me.ClearPanel.Size = New System.Drawing.Size(289, 145)
+        Me.ClearPanel.TabIndex = 54
+        Me.ClearPanel.Visible = False
         '
-        'EnableCheckBox
+        'ClearOutputCheckBox
         '
-        Me.EnableCheckBox.Checked = True
-        Me.EnableCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.EnableCheckBox.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EnableCheckBox.ForeColor = System.Drawing.Color.Indigo
-        Me.EnableCheckBox.Location = New System.Drawing.Point(31, 73)
-        Me.EnableCheckBox.Name = StringPool.PooledString257()
-        Me.EnableCheckBox.Size = New System.Drawing.Size(238, 17)
-        Me.EnableCheckBox.TabIndex = 34
-        Me.EnableCheckBox.Text = StringPool.PooledString258()
-        Me.EnableCheckBox.UseVisualStyleBackColor = True
+        Me.ClearOutputCheckBox.Checked = True
+        Me.ClearOutputCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ClearOutputCheckBox.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearOutputCheckBox.ForeColor = System.Drawing.Color.Indigo
+        Me.ClearOutputCheckBox.Location = New System.Drawing.Point(31, 73)
+        Me.ClearOutputCheckBox.Name = StringPool.PooledString257()
+        Me.ClearOutputCheckBox.Size = New System.Drawing.Size(238, 17)
+        Me.ClearOutputCheckBox.TabIndex = 34
+        Me.ClearOutputCheckBox.Text = StringPool.PooledString258()
+        Me.ClearOutputCheckBox.UseVisualStyleBackColor = True
         '
-        'ShowCheckBox
+        'ClearInputCheckBox
         '
-        Me.ShowCheckBox.Checked = True
-        Me.ShowCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ShowCheckBox.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowCheckBox.ForeColor = System.Drawing.Color.Indigo
-        Me.ShowCheckBox.Location = New System.Drawing.Point(31, 49)
-        Me.ShowCheckBox.Name = StringPool.PooledString259()
-        Me.ShowCheckBox.Size = New System.Drawing.Size(238, 17)
-        Me.ShowCheckBox.TabIndex = 33
-        Me.ShowCheckBox.Text = StringPool.PooledString260()
-        Me.ShowCheckBox.UseVisualStyleBackColor = True
+        Me.ClearInputCheckBox.Checked = True
+        Me.ClearInputCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ClearInputCheckBox.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearInputCheckBox.ForeColor = System.Drawing.Color.Indigo
+        Me.ClearInputCheckBox.Location = New System.Drawing.Point(31, 49)
+        Me.ClearInputCheckBox.Name = StringPool.PooledString259()
+        Me.ClearInputCheckBox.Size = New System.Drawing.Size(238, 17)
+        Me.ClearInputCheckBox.TabIndex = 33
+        Me.ClearInputCheckBox.Text = StringPool.PooledString260()
+        Me.ClearInputCheckBox.UseVisualStyleBackColor = True
         '
         'InnerPanel
         '
@@ -947,27 +947,27 @@ Partial Public Class MainForm
         Me.InnerPanel.Size = New System.Drawing.Size(247, 1)
         Me.InnerPanel.TabIndex = 31
         '
-        'SaveButton
+        'ClearCloseButton
         '
-        Me.SaveButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.ForeColor = System.Drawing.Color.Maroon
-        Me.SaveButton.Location = New System.Drawing.Point(145, 111)
-        Me.SaveButton.Name = StringPool.PooledString2()
-        Me.SaveButton.Size = New System.Drawing.Size(50, 22)
-        Me.SaveButton.TabIndex = 30
-        Me.SaveButton.Text = StringPool.PooledString216()
-        Me.SaveButton.UseVisualStyleBackColor = True
+        Me.ClearCloseButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearCloseButton.ForeColor = System.Drawing.Color.Maroon
+        Me.ClearCloseButton.Location = New System.Drawing.Point(145, 111)
+        Me.ClearCloseButton.Name = StringPool.PooledString2()
+        Me.ClearCloseButton.Size = New System.Drawing.Size(50, 22)
+        Me.ClearCloseButton.TabIndex = 30
+        Me.ClearCloseButton.Text = StringPool.PooledString216()
+        Me.ClearCloseButton.UseVisualStyleBackColor = True
         '
-        'ExportButton
+        'ClearOkButton
         '
-        Me.ExportButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.ForeColor = System.Drawing.Color.Maroon
-        Me.ExportButton.Location = New System.Drawing.Point(82, 111)
-        Me.ExportButton.Name = StringPool.PooledString262()
-        Me.ExportButton.Size = New System.Drawing.Size(61, 22)
-        Me.ExportButton.TabIndex = 29
-        Me.ExportButton.Text = StringPool.PooledString263()
-        Me.ExportButton.UseVisualStyleBackColor = True
+        Me.ClearOkButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearOkButton.ForeColor = System.Drawing.Color.Maroon
+        Me.ClearOkButton.Location = New System.Drawing.Point(82, 111)
+        Me.ClearOkButton.Name = StringPool.PooledString262()
+        Me.ClearOkButton.Size = New System.Drawing.Size(61, 22)
+        Me.ClearOkButton.TabIndex = 29
+        Me.ClearOkButton.Text = StringPool.PooledString263()
+        Me.ClearOkButton.UseVisualStyleBackColor = True
         '
         'DividerPanel
         '
@@ -989,34 +989,34 @@ Partial Public Class MainForm
         Me.ErrorLabel.TabIndex = 4
         Me.ErrorLabel.Text = StringPool.PooledString266()
         '
-        'GroupPanel
+        'ExportPanel
         '
-        Me.GroupPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.GroupPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.GroupPanel.Controls.Add(Me.FirstRadioButton)
-        Me.GroupPanel.Controls.Add(Me.RadioPanel)
-        Me.GroupPanel.Controls.Add(Me.BrowseButton)
-        Me.GroupPanel.Controls.Add(Me.ClearButton)
-        Me.GroupPanel.Controls.Add(Me.ButtonPanel)
-        Me.GroupPanel.Controls.Add(Me.CaptionLabel)
-        Me.GroupPanel.Controls.Add(Me.SecondRadioButton)
-        Me.GroupPanel.Location = New System.Drawing.Point(274, 389)
-        Me.GroupPanel.Name = StringPool.PooledString267()
-        Me.GroupPanel.Size = New System.Drawing.Size(289, 147)
-        Me.GroupPanel.TabIndex = 55
-        Me.GroupPanel.Visible = False
+        Me.ExportPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ExportPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ExportPanel.Controls.Add(Me.RtfRadioButton)
+        Me.ExportPanel.Controls.Add(Me.RadioPanel)
+        Me.ExportPanel.Controls.Add(Me.ExportCloseButton)
+        Me.ExportPanel.Controls.Add(Me.ExportOkButton)
+        Me.ExportPanel.Controls.Add(Me.ButtonPanel)
+        Me.ExportPanel.Controls.Add(Me.CaptionLabel)
+        Me.ExportPanel.Controls.Add(Me.HtmlRadioButton)
+        Me.ExportPanel.Location = New System.Drawing.Point(274, 389)
+        Me.ExportPanel.Name = StringPool.PooledString267()
+        Me.ExportPanel.Size = New System.Drawing.Size(289, 147)
+        Me.ExportPanel.TabIndex = 55
+        Me.ExportPanel.Visible = False
         '
-        'FirstRadioButton
+        'RtfRadioButton
         '
-        Me.FirstRadioButton.AutoSize = True
-        Me.FirstRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstRadioButton.ForeColor = System.Drawing.Color.Indigo
-        Me.FirstRadioButton.Location = New System.Drawing.Point(38, 47)
-        Me.FirstRadioButton.Name = StringPool.PooledString268()
-        Me.FirstRadioButton.Size = New System.Drawing.Size(113, 22)
-        Me.FirstRadioButton.TabIndex = 32
-        Me.FirstRadioButton.Text = StringPool.PooledString269()
-        Me.FirstRadioButton.UseVisualStyleBackColor = True
+        Me.RtfRadioButton.AutoSize = True
+        Me.RtfRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RtfRadioButton.ForeColor = System.Drawing.Color.Indigo
+        Me.RtfRadioButton.Location = New System.Drawing.Point(38, 47)
+        Me.RtfRadioButton.Name = StringPool.PooledString268()
+        Me.RtfRadioButton.Size = New System.Drawing.Size(113, 22)
+        Me.RtfRadioButton.TabIndex = 32
+        Me.RtfRadioButton.Text = StringPool.PooledString269()
+        Me.RtfRadioButton.UseVisualStyleBackColor = True
         '
         'RadioPanel
         '
@@ -1027,27 +1027,27 @@ Partial Public Class MainForm
         Me.RadioPanel.Size = New System.Drawing.Size(247, 1)
         Me.RadioPanel.TabIndex = 31
         '
-        'BrowseButton
+        'ExportCloseButton
         '
-        Me.BrowseButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowseButton.ForeColor = System.Drawing.Color.Maroon
-        Me.BrowseButton.Location = New System.Drawing.Point(145, 115)
-        Me.BrowseButton.Name = StringPool.PooledString271()
-        Me.BrowseButton.Size = New System.Drawing.Size(50, 22)
-        Me.BrowseButton.TabIndex = 30
-        Me.BrowseButton.Text = StringPool.PooledString216()
-        Me.BrowseButton.UseVisualStyleBackColor = True
+        Me.ExportCloseButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExportCloseButton.ForeColor = System.Drawing.Color.Maroon
+        Me.ExportCloseButton.Location = New System.Drawing.Point(145, 115)
+        Me.ExportCloseButton.Name = StringPool.PooledString271()
+        Me.ExportCloseButton.Size = New System.Drawing.Size(50, 22)
+        Me.ExportCloseButton.TabIndex = 30
+        Me.ExportCloseButton.Text = StringPool.PooledString216()
+        Me.ExportCloseButton.UseVisualStyleBackColor = True
         '
-        'ClearButton
+        'ExportOkButton
         '
-        Me.ClearButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearButton.ForeColor = System.Drawing.Color.Maroon
-        Me.ClearButton.Location = New System.Drawing.Point(82, 115)
-        Me.ClearButton.Name = StringPool.PooledString272()
-        Me.ClearButton.Size = New System.Drawing.Size(61, 22)
-        Me.ClearButton.TabIndex = 29
-        Me.ClearButton.Text = StringPool.PooledString218()
-        Me.ClearButton.UseVisualStyleBackColor = True
+        Me.ExportOkButton.Font = New System.Drawing.Font(StringPool.PooledString214(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExportOkButton.ForeColor = System.Drawing.Color.Maroon
+        Me.ExportOkButton.Location = New System.Drawing.Point(82, 115)
+        Me.ExportOkButton.Name = StringPool.PooledString272()
+        Me.ExportOkButton.Size = New System.Drawing.Size(61, 22)
+        Me.ExportOkButton.TabIndex = 29
+        Me.ExportOkButton.Text = StringPool.PooledString218()
+        Me.ExportOkButton.UseVisualStyleBackColor = True
         '
         'ButtonPanel
         '
@@ -1069,27 +1069,27 @@ Partial Public Class MainForm
         Me.CaptionLabel.TabIndex = 4
         Me.CaptionLabel.Text = StringPool.PooledString275()
         '
-        'SecondRadioButton
+        'HtmlRadioButton
         '
-        Me.SecondRadioButton.AutoSize = True
-        Me.SecondRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondRadioButton.ForeColor = System.Drawing.Color.Indigo
-        Me.SecondRadioButton.Location = New System.Drawing.Point(38, 76)
-        Me.SecondRadioButton.Name = StringPool.PooledString276()
-        Me.SecondRadioButton.Size = New System.Drawing.Size(135, 22)
-        Me.SecondRadioButton.TabIndex = 1
-        Me.SecondRadioButton.Text = StringPool.PooledString277()
-        Me.SecondRadioButton.UseVisualStyleBackColor = True
+        Me.HtmlRadioButton.AutoSize = True
+        Me.HtmlRadioButton.Font = New System.Drawing.Font(StringPool.PooledString159(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HtmlRadioButton.ForeColor = System.Drawing.Color.Indigo
+        Me.HtmlRadioButton.Location = New System.Drawing.Point(38, 76)
+        Me.HtmlRadioButton.Name = StringPool.PooledString276()
+        Me.HtmlRadioButton.Size = New System.Drawing.Size(135, 22)
+        Me.HtmlRadioButton.TabIndex = 1
+        Me.HtmlRadioButton.Text = StringPool.PooledString277()
+        Me.HtmlRadioButton.UseVisualStyleBackColor = True
         '
-        'OptionsPanel
+        'MenuPanel
         '
-        Me.OptionsPanel.BackColor = System.Drawing.SystemColors.Control
-        Me.OptionsPanel.Controls.Add(Me.MainMenuBar)
-        Me.OptionsPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.OptionsPanel.Location = New System.Drawing.Point(3, 3)
-        Me.OptionsPanel.Name = StringPool.PooledString278()
-        Me.OptionsPanel.Size = New System.Drawing.Size(420, 28)
-        Me.OptionsPanel.TabIndex = 59
+        Me.MenuPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.MenuPanel.Controls.Add(Me.MainMenuBar)
+        Me.MenuPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MenuPanel.Location = New System.Drawing.Point(3, 3)
+        Me.MenuPanel.Name = StringPool.PooledString278()
+        Me.MenuPanel.Size = New System.Drawing.Size(420, 28)
+        Me.MenuPanel.TabIndex = 59
         '
         'StatusPanel
         '
@@ -1133,9 +1133,9 @@ Partial Public Class MainForm
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 48.91827!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.84135!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.TableLayoutPanel2.Controls.Add(Me.PrintButton, 2, 0)
-        Me.TableLayoutPanel2.Controls.Add(Me.ActionButton, 1, 0)
-        Me.TableLayoutPanel2.Controls.Add(Me.OptionsPanel, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.ExportButton, 2, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.ClearButton, 1, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.MenuPanel, 0, 0)
         Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel2.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel2.Name = StringPool.PooledString281()
@@ -1144,30 +1144,30 @@ Partial Public Class MainForm
         Me.TableLayoutPanel2.Size = New System.Drawing.Size(869, 34)
         Me.TableLayoutPanel2.TabIndex = 0
         '
-        'OtpPanel
+        'WaitPanel
         '
-        Me.OtpPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.OtpPanel.Controls.Add(Me.Label6)
-        Me.OtpPanel.Controls.Add(Me.Label8)
-        Me.OtpPanel.Location = New System.Drawing.Point(331, 305)
-        Me.OtpPanel.Name = StringPool.PooledString128()
-        Me.OtpPanel.Size = New System.Drawing.Size(212, 48)
-        Me.OtpPanel.TabIndex = 83
-        Me.OtpPanel.Visible = False
+        Me.WaitPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.WaitPanel.Controls.Add(Me.WaitLabel)
+        Me.WaitPanel.Controls.Add(Me.Label8)
+        Me.WaitPanel.Location = New System.Drawing.Point(331, 305)
+        Me.WaitPanel.Name = StringPool.PooledString128()
+        Me.WaitPanel.Size = New System.Drawing.Size(212, 48)
+        Me.WaitPanel.TabIndex = 83
+        Me.WaitPanel.Visible = False
         '
-        'Label6
+        'WaitLabel
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Font = New System.Drawing.Font(StringPool.PooledString11(), 8.25!)
-        Me.Label6.ForeColor = System.Drawing.Color.Black
-        Me.Label6.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.Label6.Location = New System.Drawing.Point(50, 17)
-        Me.Label6.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label6.Name = StringPool.PooledString129()
-        Me.Label6.Size = New System.Drawing.Size(79, 13)
-        Me.Label6.TabIndex = 60
-        Me.Label6.Text = StringPool.PooledString130()
+        Me.WaitLabel.AutoSize = True
+        Me.WaitLabel.BackColor = System.Drawing.Color.Transparent
+        Me.WaitLabel.Font = New System.Drawing.Font(StringPool.PooledString11(), 8.25!)
+        Me.WaitLabel.ForeColor = System.Drawing.Color.Black
+        Me.WaitLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.WaitLabel.Location = New System.Drawing.Point(50, 17)
+        Me.WaitLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.WaitLabel.Name = StringPool.PooledString129()
+        Me.WaitLabel.Size = New System.Drawing.Size(79, 13)
+        Me.WaitLabel.TabIndex = 60
+        Me.WaitLabel.Text = StringPool.PooledString130()
         '
         'Label8
         '
@@ -1187,14 +1187,14 @@ Partial Public Class MainForm
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(875, 658)
-        Me.Controls.Add(Me.OtpPanel)
-        Me.Controls.Add(Me.LeftPanel)
-        Me.Controls.Add(Me.SidePanel)
+        Me.Controls.Add(Me.WaitPanel)
+        Me.Controls.Add(Me.LoadingPanel)
+        Me.Controls.Add(Me.ClearPanel)
         Me.Controls.Add(Me.InfoPanel)
         Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.Controls.Add(Me.TopPanel)
-        Me.Controls.Add(Me.ToolbarPanel)
-        Me.Controls.Add(Me.GroupPanel)
+        Me.Controls.Add(Me.AboutPanel)
+        Me.Controls.Add(Me.OpenPanel)
+        Me.Controls.Add(Me.ExportPanel)
         Me.Font = New System.Drawing.Font(StringPool.PooledString159(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject(StringPool.PooledString282()), System.Drawing.Icon)
@@ -1216,26 +1216,26 @@ Partial Public Class MainForm
         Me.MainMenuBar.ResumeLayout(False)
         Me.MainMenuBar.PerformLayout()
         Me.InfoPanel.ResumeLayout(False)
-        Me.ToolbarPanel.ResumeLayout(False)
-        Me.ToolbarPanel.PerformLayout()
+        Me.OpenPanel.ResumeLayout(False)
+        Me.OpenPanel.PerformLayout()
         Me.MainStatusStrip.ResumeLayout(False)
         Me.MainStatusStrip.PerformLayout()
-        Me.TopPanel.ResumeLayout(False)
-        Me.TopPanel.PerformLayout()
-        Me.LeftPanel.ResumeLayout(False)
-        Me.LeftPanel.PerformLayout()
-        Me.SidePanel.ResumeLayout(False)
-        Me.SidePanel.PerformLayout()
-        Me.GroupPanel.ResumeLayout(False)
-        Me.GroupPanel.PerformLayout()
-        Me.OptionsPanel.ResumeLayout(False)
-        Me.OptionsPanel.PerformLayout()
+        Me.AboutPanel.ResumeLayout(False)
+        Me.AboutPanel.PerformLayout()
+        Me.LoadingPanel.ResumeLayout(False)
+        Me.LoadingPanel.PerformLayout()
+        Me.ClearPanel.ResumeLayout(False)
+        Me.ClearPanel.PerformLayout()
+        Me.ExportPanel.ResumeLayout(False)
+        Me.ExportPanel.PerformLayout()
+        Me.MenuPanel.ResumeLayout(False)
+        Me.MenuPanel.PerformLayout()
         Me.StatusPanel.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.Panel8.ResumeLayout(False)
         Me.TableLayoutPanel2.ResumeLayout(False)
-        Me.OtpPanel.ResumeLayout(False)
-        Me.OtpPanel.PerformLayout()
+        Me.WaitPanel.ResumeLayout(False)
+        Me.WaitPanel.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub

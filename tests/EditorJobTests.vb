@@ -25,12 +25,12 @@ Public Class EditorJobTests
 
         Using New DialogAnswer(DialogResult.OK, form.OpenFileDialog1, file)
             form.OpenMenuItem.PerformClick()
-            Assert.True(form.ToolbarPanel.Visible)
-            form.ReloadButton.PerformClick()
+            Assert.True(form.OpenPanel.Visible)
+            form.OpenOkButton.PerformClick()
         End Using
 
         Assert.Equal("from file", form.InputTextBox.Text)
-        Assert.False(form.ToolbarPanel.Visible)
+        Assert.False(form.OpenPanel.Visible)
     End Sub
 
     <Fact>
@@ -42,8 +42,8 @@ Public Class EditorJobTests
 
         Using New DialogAnswer(DialogResult.OK, form.OpenFileDialog1, file)
             form.ImportMenuItem.PerformClick()
-            form.ToolbarSecondRadioButton.Checked = True
-            form.ReloadButton.PerformClick()
+            form.AppendRadioButton.Checked = True
+            form.OpenOkButton.PerformClick()
         End Using
 
         Assert.StartsWith("first", form.InputTextBox.Text)
@@ -52,7 +52,7 @@ Public Class EditorJobTests
         Dim appended As String = form.InputTextBox.Text
         Using New DialogAnswer(DialogResult.Cancel)
             form.ImportMenuItem.PerformClick()
-            form.ReloadButton.PerformClick()
+            form.OpenOkButton.PerformClick()
         End Using
         Assert.Equal(appended, form.InputTextBox.Text)
     End Sub
@@ -62,11 +62,11 @@ Public Class EditorJobTests
     <InlineData("out.rtf")>
     Public Sub SaveWritesTheOutput(name As String)
         Dim form As MainForm = StartForm()
-        form.PreviewTextBox.Text = "out"
+        form.OutputTextBox.Text = "out"
         Dim file As String = Path.Combine(_folder, name)
 
         Using answer As New DialogAnswer(DialogResult.OK, form.SaveFileDialog1, file)
-            If name.EndsWith(StringPool.PooledString767) Then form.SaveMenuItem.PerformClick() Else form.ConfirmButton.PerformClick()
+            If name.EndsWith(StringPool.PooledString767) Then form.SaveMenuItem.PerformClick() Else form.SaveButton.PerformClick()
             Assert.Equal(2, answer.Answered)
         End Using
 
@@ -86,13 +86,13 @@ Public Class EditorJobTests
 
         Assert.Equal(StringPool.PooledString778 & form.InputTextBox.TextLength, form.StatusLabelThree.Text)
         Assert.Equal(StringPool.PooledString779 & StringPool.PooledString286.Length, form.StatusLabelFour.Text)
-        Assert.True(form.ConvertButton.Enabled AndAlso form.ActionButton.Enabled)
-        Assert.False(form.PrintButton.Enabled)
+        Assert.True(form.ConvertButton.Enabled AndAlso form.ClearButton.Enabled)
+        Assert.False(form.ExportButton.Enabled)
 
-        form.PreviewTextBox.Text = "out"
+        form.OutputTextBox.Text = "out"
         form.InputTextBox.Text = ""
         Assert.False(form.ConvertButton.Enabled)
-        Assert.True(form.ActionButton.Enabled AndAlso form.PrintButton.Enabled)
+        Assert.True(form.ClearButton.Enabled AndAlso form.ExportButton.Enabled)
     End Sub
 
     <Theory>
@@ -102,19 +102,19 @@ Public Class EditorJobTests
     Public Sub ClearEmptiesTheCheckedBoxes(output As Boolean, input As Boolean)
         Dim form As MainForm = StartForm()
         form.InputTextBox.Text = "in"
-        form.PreviewTextBox.Text = "out"
+        form.OutputTextBox.Text = "out"
 
-        form.ActionButton.PerformClick()
-        Assert.True(form.SidePanel.Visible)
-        form.EnableCheckBox.Checked = output
-        form.ShowCheckBox.Checked = input
-        form.ExportButton.PerformClick()
+        form.ClearButton.PerformClick()
+        Assert.True(form.ClearPanel.Visible)
+        form.ClearOutputCheckBox.Checked = output
+        form.ClearInputCheckBox.Checked = input
+        form.ClearOkButton.PerformClick()
 
         Assert.Equal(If(input, "", "in"), form.InputTextBox.Text)
-        Assert.Equal(If(output, "", "out"), form.PreviewTextBox.Text)
-        Assert.False(form.SidePanel.Visible)
-        Assert.Equal(Not output, form.PrintButton.Enabled)
-        Assert.Equal(Not (input And output), form.ActionButton.Enabled)
+        Assert.Equal(If(output, "", "out"), form.OutputTextBox.Text)
+        Assert.False(form.ClearPanel.Visible)
+        Assert.Equal(Not output, form.ExportButton.Enabled)
+        Assert.Equal(Not (input And output), form.ClearButton.Enabled)
     End Sub
 
     <Theory>
@@ -122,19 +122,19 @@ Public Class EditorJobTests
     <InlineData(False)>
     Public Sub ExportWritesTheOutputAsRtfOrHtml(rtf As Boolean)
         Dim form As MainForm = StartForm()
-        form.PreviewTextBox.Text = "a" & StringPool.PooledString454 & "b"
+        form.OutputTextBox.Text = "a" & StringPool.PooledString454 & "b"
 
-        form.PrintButton.PerformClick()
-        Assert.True(form.GroupPanel.Visible)
-        form.FirstRadioButton.Checked = rtf
-        form.SecondRadioButton.Checked = Not rtf
-        form.ClearButton.PerformClick()
+        form.ExportButton.PerformClick()
+        Assert.True(form.ExportPanel.Visible)
+        form.RtfRadioButton.Checked = rtf
+        form.HtmlRadioButton.Checked = Not rtf
+        form.ExportOkButton.PerformClick()
 
-        Assert.False(form.GroupPanel.Visible)
+        Assert.False(form.ExportPanel.Visible)
         If rtf Then
             Dim written As New RichTextBox()
             written.LoadFile(Path.GetTempPath() & StringPool.PooledString780, RichTextBoxStreamType.RichText)
-            Assert.Equal(form.PreviewTextBox.Text, written.Text.TrimEnd())
+            Assert.Equal(form.OutputTextBox.Text, written.Text.TrimEnd())
         Else
             Assert.Equal(StringPool.PooledString782 & "a" & StringPool.PooledString784 & "b" & StringPool.PooledString783,
                          IO.File.ReadAllText(Path.GetTempPath() & StringPool.PooledString781))
@@ -144,11 +144,11 @@ Public Class EditorJobTests
     <Fact>
     Public Sub PopupPanelsShowAndClose()
         Dim form As MainForm = StartForm()
-        form.PreviewTextBox.Text = "out"
-        Dim jobs = {(Show:=CType(Sub() form.AboutMenuItem.PerformClick(), Action), Panel:=form.TopPanel, Close:=form.OkButton),
-                    (Show:=Sub() form.OpenMenuItem.PerformClick(), Panel:=form.ToolbarPanel, Close:=form.ToolbarSaveButton),
-                    (Show:=Sub() form.ActionButton.PerformClick(), Panel:=form.SidePanel, Close:=form.SaveButton),
-                    (Show:=Sub() form.ExportMenuItem.PerformClick(), Panel:=form.GroupPanel, Close:=form.BrowseButton)}
+        form.OutputTextBox.Text = "out"
+        Dim jobs = {(Show:=CType(Sub() form.AboutMenuItem.PerformClick(), Action), Panel:=form.AboutPanel, Close:=form.AboutCloseButton),
+                    (Show:=Sub() form.OpenMenuItem.PerformClick(), Panel:=form.OpenPanel, Close:=form.OpenCloseButton),
+                    (Show:=Sub() form.ClearButton.PerformClick(), Panel:=form.ClearPanel, Close:=form.ClearCloseButton),
+                    (Show:=Sub() form.ExportMenuItem.PerformClick(), Panel:=form.ExportPanel, Close:=form.ExportCloseButton)}
 
         For Each job In jobs
             job.Show()
@@ -156,7 +156,7 @@ Public Class EditorJobTests
             job.Close.PerformClick()
             Assert.False(job.Panel.Visible)
         Next
-        Assert.Equal("out", form.PreviewTextBox.Text)
+        Assert.Equal("out", form.OutputTextBox.Text)
     End Sub
 
     <Fact>
@@ -168,14 +168,14 @@ Public Class EditorJobTests
         Assert.Equal("abc def", form.InputTextBox.SelectedText)
         form.CopyMenuItem.PerformClick()
 
-        form.PreviewTextBox.Focus()
+        form.OutputTextBox.Focus()
         form.PasteMenuItem.PerformClick()
-        Assert.Equal("abc def", form.PreviewTextBox.Text.TrimEnd())
+        Assert.Equal("abc def", form.OutputTextBox.Text.TrimEnd())
         form.SelectAllMenuItem.PerformClick()
         form.CutMenuItem.PerformClick()
-        Assert.Equal("", form.PreviewTextBox.Text)
+        Assert.Equal("", form.OutputTextBox.Text)
         form.UndoMenuItem.PerformClick()
-        Assert.Equal("abc def", form.PreviewTextBox.Text.TrimEnd())
+        Assert.Equal("abc def", form.OutputTextBox.Text.TrimEnd())
         Assert.Equal("abc def", form.InputTextBox.Text)
     End Sub
 
@@ -183,7 +183,7 @@ Public Class EditorJobTests
     Public Sub DraggingMovesAPanelWithTheMouse()
         Dim form As MainForm = StartForm()
         form.AboutMenuItem.PerformClick()
-        Dim panel As Panel = form.TopPanel
+        Dim panel As Panel = form.AboutPanel
         Cursor.Position = form.PointToScreen(New Point(panel.Left + 10, panel.Top + 10))
         Raise(panel, "OnMouseDown", MouseButtons.Left, 10, 10)
         Dim start As Point = panel.Location

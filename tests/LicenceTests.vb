@@ -49,7 +49,7 @@ Public Class LicenceTests
         AppState.StatusMessage = "status"
         form.AboutMenuItem.PerformClick()
         Using answer As New DialogAnswer(DialogResult.OK)
-            form.CancelButton.PerformClick()
+            form.AccountInfoButton.PerformClick()
             Assert.Contains("status", Assert.Single(answer.Shown))
         End Using
     End Sub
