@@ -6,7 +6,7 @@ Partial Public Class MainForm
 
     Dim _lastClickPoint As New Point
 
-    Dim _exportFolder As String = Global.Text.StringPool.PooledString144()
+    Dim _savePath As String = Global.Text.StringPool.PooledString144()
 
     Dim _clipboardText As String = Global.Text.StringPool.PooledString36()
 

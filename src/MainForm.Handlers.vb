@@ -10,26 +10,26 @@ Imports Text
 Partial Public Class MainForm
     Inherits Form
 
-    Public Sub SaveDocument(ByVal as_rt As RichTextBox, ByVal sp As String)
+    Public Sub SaveDocument(ByVal box As RichTextBox, ByVal filePath As String)
 
         Try
 
-            If sp = StringPool.PooledString144 Then
+            If filePath = StringPool.PooledString144 Then
                 SaveFileDialog1.Filter = StringPool.PooledString765
                 SaveFileDialog1.Title = StringPool.PooledString766
                 SaveFileDialog1.FileName = Nothing
                 SaveFileDialog1.ShowDialog()
                 If Not SaveFileDialog1.FileName = StringPool.PooledString36 Then
 
-                    sp = SaveFileDialog1.FileName
-                    Dim FI As New FileInfo(sp)
+                    filePath = SaveFileDialog1.FileName
+                    Dim FI As New FileInfo(filePath)
                     If FI.Extension = StringPool.PooledString767 Then
 
-                        as_rt.Text = as_rt.Text + StringPool.PooledString287
-                        as_rt.SaveFile(sp, RichTextBoxStreamType.UnicodePlainText)
+                        box.Text = box.Text + StringPool.PooledString287
+                        box.SaveFile(filePath, RichTextBoxStreamType.UnicodePlainText)
 
                     Else
-                        as_rt.SaveFile(sp)
+                        box.SaveFile(filePath)
                     End If
 
                     MessageBox.Show(StringPool.PooledString768, StringPool.PooledString769, MessageBoxButtons.OK)
@@ -37,7 +37,7 @@ Partial Public Class MainForm
                 End If
 
             Else
-                as_rt.SaveFile(sp)
+                box.SaveFile(filePath)
                 MessageBox.Show(StringPool.PooledString768, StringPool.PooledString769, MessageBoxButtons.OK)
 
             End If
@@ -47,10 +47,10 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HandleSaveDocumentClick(ByVal s As Object, ByVal e As EventArgs) Handles SaveMenuItem.Click, SaveButton.Click
-        SaveDocument(OutputTextBox, _exportFolder)
+        SaveDocument(OutputTextBox, _savePath)
     End Sub
 
-    Public Sub ShowFindPanel()
+    Public Sub ShowOpenPanel()
 
         OpenPanel.Left = 200
         OpenPanel.Top = 200
@@ -58,8 +58,8 @@ Partial Public Class MainForm
         OpenPanel.BringToFront()
 
     End Sub
-    Public Sub OpenDocument(ByRef as_rt As RichTextBox, ByRef sp As String)
-        Dim old As Integer = LoadingPanel.Height
+    Public Sub OpenDocument(ByRef box As RichTextBox, ByRef filePath As String)
+        Dim oldHeight As Integer = LoadingPanel.Height
         OpenFileDialog1.Filter = StringPool.PooledString770
         OpenFileDialog1.Title = StringPool.PooledString771
         OpenFileDialog1.FileName = Nothing
@@ -74,20 +74,20 @@ Partial Public Class MainForm
         Application.DoEvents()
         If Not OpenFileDialog1.FileName = StringPool.PooledString36 Then
 
-            sp = OpenFileDialog1.FileName
+            filePath = OpenFileDialog1.FileName
 
             Try
                 ' Check for RTF file
-                If Path.GetExtension(sp).ToLower = StringPool.PooledString774 Then
-                    as_rt.LoadFile(sp, RichTextBoxStreamType.RichText)
-                    as_rt.SelectAll()
-                    as_rt.Copy()
-                    as_rt.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
+                If Path.GetExtension(filePath).ToLower = StringPool.PooledString774 Then
+                    box.LoadFile(filePath, RichTextBoxStreamType.RichText)
+                    box.SelectAll()
+                    box.Copy()
+                    box.Paste(DataFormats.GetFormat(DataFormats.UnicodeText))
                 Else
-                    as_rt.LoadFile(sp, RichTextBoxStreamType.UnicodePlainText)
+                    box.LoadFile(filePath, RichTextBoxStreamType.UnicodePlainText)
                 End If
 
-                as_rt.SelectionStart = as_rt.Text.Length
+                box.SelectionStart = box.Text.Length
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -97,7 +97,7 @@ Partial Public Class MainForm
         PositionStatusLabel.Text = StringPool.PooledString775
         TitleLabel.Text = StringPool.PooledString776
         LoadingPanel.Visible = False
-        LoadingPanel.Height = old 'reset the height
+        LoadingPanel.Height = oldHeight 'reset the height
 
 
         ExportCloseButton.Visible = True
@@ -133,8 +133,8 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleFindClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenMenuItem.Click, ImportMenuItem.Click
-        ShowFindPanel()
+    Private Sub HandleOpenPanelClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenMenuItem.Click, ImportMenuItem.Click
+        ShowOpenPanel()
 
 
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleFindCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenCloseButton.Click
+    Private Sub HandleOpenPanelCloseClick(ByVal s As Object, ByVal e As EventArgs) Handles OpenCloseButton.Click
 
 
         OpenPanel.Visible = False
@@ -183,7 +183,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleReplaceClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearButton.Click
+    Private Sub HandleClearPanelClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearButton.Click
 
         ClearPanel.Left = 200
         ClearPanel.Top = 200
@@ -191,19 +191,19 @@ Partial Public Class MainForm
         ClearPanel.BringToFront()
 
     End Sub
-    Private Sub HandleReplaceOptionsChanged(ByVal s As Object, ByVal e As EventArgs) Handles ClearOkButton.Click
+    Private Sub HandleClearClick(ByVal s As Object, ByVal e As EventArgs) Handles ClearOkButton.Click
 
-        If (ClearOutputCheckBox.Checked = True) And (ClearInputCheckBox.Checked = True) Then
+        If ClearOutputCheckBox.Checked And ClearInputCheckBox.Checked Then
 
             OutputTextBox.Text = StringPool.PooledString36
             InputTextBox.Text = StringPool.PooledString36
 
-        ElseIf ClearOutputCheckBox.Checked = True Then
+        ElseIf ClearOutputCheckBox.Checked Then
 
             OutputTextBox.Text = StringPool.PooledString36
             ExportButton.Enabled = False
 
-        ElseIf ClearInputCheckBox.Checked = True Then
+        ElseIf ClearInputCheckBox.Checked Then
 
             InputTextBox.Text = StringPool.PooledString36
 
@@ -257,30 +257,28 @@ Partial Public Class MainForm
 
         ExportPanel.Visible = False
 
-        Dim appath As String
-
-        appath = Path.GetTempPath
+        Dim tempFolder As String = Path.GetTempPath
 
         If RtfRadioButton.Checked Then
 
 
-            If File.Exists(appath + StringPool.PooledString780) Then
-                File.Delete(appath + StringPool.PooledString780)
+            If File.Exists(tempFolder + StringPool.PooledString780) Then
+                File.Delete(tempFolder + StringPool.PooledString780)
             End If
 
-            OutputTextBox.SaveFile(appath + StringPool.PooledString780, RichTextBoxStreamType.RichText)
+            OutputTextBox.SaveFile(tempFolder + StringPool.PooledString780, RichTextBoxStreamType.RichText)
 
-            If Err.Number = 0 Then Process.Start(appath + StringPool.PooledString780)
+            If Err.Number = 0 Then Process.Start(tempFolder + StringPool.PooledString780)
 
         Else
 
-            If File.Exists(appath + StringPool.PooledString781) Then
-                File.Delete(appath + StringPool.PooledString781)
+            If File.Exists(tempFolder + StringPool.PooledString781) Then
+                File.Delete(tempFolder + StringPool.PooledString781)
             End If
 
             BufferTextBox.Text = StringPool.PooledString782 & OutputTextBox.Text & StringPool.PooledString783
 
-            _fileStream = New FileStream(appath + StringPool.PooledString781, FileMode.OpenOrCreate, FileAccess.Write)
+            _fileStream = New FileStream(tempFolder + StringPool.PooledString781, FileMode.OpenOrCreate, FileAccess.Write)
 
             Dim sw As StreamWriter = New StreamWriter(_fileStream)
 
@@ -291,12 +289,12 @@ Partial Public Class MainForm
             sw.Close()
             _fileStream.Close()
 
-            If Err.Number = 0 Then Process.Start(appath + StringPool.PooledString781)
+            If Err.Number = 0 Then Process.Start(tempFolder + StringPool.PooledString781)
 
         End If
 
     End Sub
-    Private Sub HandleInsertClick(ByVal s As Object, ByVal e As EventArgs) Handles ExportButton.Click, ExportMenuItem.Click
+    Private Sub HandleExportPanelClick(ByVal s As Object, ByVal e As EventArgs) Handles ExportButton.Click, ExportMenuItem.Click
 
 
         ExportPanel.Left = 177
@@ -308,7 +306,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HandleResizeClick(ByVal s As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub HandleResize(ByVal s As Object, ByVal e As EventArgs) Handles Me.Resize
 
         Me.Width = 840
         Me.Height = 546
@@ -344,16 +342,16 @@ Partial Public Class MainForm
         PanelDragger.ClearMouseOffset(e, CType(s, Panel))
     End Sub
 
-    Private Sub HandleInsertCloseClick(s As Object, e As EventArgs) Handles ExportCloseButton.Click
+    Private Sub HandleExportPanelCloseClick(s As Object, e As EventArgs) Handles ExportCloseButton.Click
         ExportPanel.Visible = False
     End Sub
 
-    Private Sub HandleReplaceCloseClick(s As Object, e As EventArgs) Handles ClearCloseButton.Click
+    Private Sub HandleClearPanelCloseClick(s As Object, e As EventArgs) Handles ClearCloseButton.Click
         ClearPanel.Visible = False
     End Sub
 
     Private Sub ConfirmClose(s As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If (MessageBox.Show(StringPool.PooledString785, StringPool.PooledString786, MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK) = False Then
+        If MessageBox.Show(StringPool.PooledString785, StringPool.PooledString786, MessageBoxButtons.OKCancel, MessageBoxIcon.Question) <> DialogResult.OK Then
             e.Cancel = True
         Else
 
@@ -362,10 +360,10 @@ Partial Public Class MainForm
 
         End If
     End Sub
-    Private Sub HandleSaveClick(s As Object, e As EventArgs) Handles AccountMenuItem.Click
+    Private Sub HandleAccountClick(s As Object, e As EventArgs) Handles AccountMenuItem.Click
         ShowLoadingAndWait()
     End Sub
-    Private Sub HandleLoadClick(s As Object, e As EventArgs) Handles AccountInfoButton.Click
+    Private Sub HandleAccountInfoClick(s As Object, e As EventArgs) Handles AccountInfoButton.Click
         ShowAccountInfo()
     End Sub
 
