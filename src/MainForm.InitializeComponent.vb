@@ -376,14 +376,14 @@ Partial Public Class MainForm
         'FileMenu
         '
         Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.OpenSeparator, Me.ConvertMenu, Me.SaveMenuItem, Me.ExitSeparator, Me.ExitMenuItem})
-        Me.FileMenu.Image = CType(Images.FileImage, System.Drawing.Image)
+        Me.FileMenu.Image = Images.FileImage
         Me.FileMenu.Name = StringPool.PooledString171()
         Me.FileMenu.Size = New System.Drawing.Size(53, 24)
         Me.FileMenu.Text = StringPool.PooledString172()
         '
         'OpenMenuItem
         '
-        Me.OpenMenuItem.Image = CType(Images.OpenImage, System.Drawing.Image)
+        Me.OpenMenuItem.Image = Images.OpenImage
         Me.OpenMenuItem.Name = StringPool.PooledString173()
         Me.OpenMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
         Me.OpenMenuItem.Size = New System.Drawing.Size(235, 22)
@@ -404,7 +404,7 @@ Partial Public Class MainForm
         '
         'SaveMenuItem
         '
-        Me.SaveMenuItem.Image = CType(Images.SaveImage, System.Drawing.Image)
+        Me.SaveMenuItem.Image = Images.SaveImage
         Me.SaveMenuItem.Name = StringPool.PooledString178()
         Me.SaveMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.SaveMenuItem.Size = New System.Drawing.Size(235, 22)
@@ -417,7 +417,7 @@ Partial Public Class MainForm
         '
         'ExitMenuItem
         '
-        Me.ExitMenuItem.Image = CType(Images.ExitImage, System.Drawing.Image)
+        Me.ExitMenuItem.Image = Images.ExitImage
         Me.ExitMenuItem.Name = StringPool.PooledString181()
         Me.ExitMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.ExitMenuItem.Text = StringPool.PooledString182()
@@ -425,14 +425,14 @@ Partial Public Class MainForm
         'EditMenu
         '
         Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoMenuItem, Me.CopyMenuItem, Me.CutMenuItem, Me.PasteMenuItem, Me.EditSeparator, Me.SelectAllMenuItem})
-        Me.EditMenu.Image = CType(Images.EditImage, System.Drawing.Image)
+        Me.EditMenu.Image = Images.EditImage
         Me.EditMenu.Name = StringPool.PooledString183()
         Me.EditMenu.Size = New System.Drawing.Size(55, 24)
         Me.EditMenu.Text = StringPool.PooledString184()
         '
         'UndoMenuItem
         '
-        Me.UndoMenuItem.Image = CType(Images.UndoImage, System.Drawing.Image)
+        Me.UndoMenuItem.Image = Images.UndoImage
         Me.UndoMenuItem.Name = StringPool.PooledString185()
         Me.UndoMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
         Me.UndoMenuItem.Size = New System.Drawing.Size(164, 22)
@@ -440,7 +440,7 @@ Partial Public Class MainForm
         '
         'CopyMenuItem
         '
-        Me.CopyMenuItem.Image = CType(Images.CopyImage, System.Drawing.Image)
+        Me.CopyMenuItem.Image = Images.CopyImage
         Me.CopyMenuItem.Name = StringPool.PooledString187()
         Me.CopyMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.CopyMenuItem.Size = New System.Drawing.Size(164, 22)
@@ -448,7 +448,7 @@ Partial Public Class MainForm
         '
         'CutMenuItem
         '
-        Me.CutMenuItem.Image = CType(Images.CutImage, System.Drawing.Image)
+        Me.CutMenuItem.Image = Images.CutImage
         Me.CutMenuItem.Name = StringPool.PooledString189()
         Me.CutMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
         Me.CutMenuItem.Size = New System.Drawing.Size(164, 22)
@@ -456,7 +456,7 @@ Partial Public Class MainForm
         '
         'PasteMenuItem
         '
-        Me.PasteMenuItem.Image = CType(Images.PasteImage, System.Drawing.Image)
+        Me.PasteMenuItem.Image = Images.PasteImage
         Me.PasteMenuItem.Name = StringPool.PooledString191()
         Me.PasteMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
         Me.PasteMenuItem.Size = New System.Drawing.Size(164, 22)
@@ -469,7 +469,7 @@ Partial Public Class MainForm
         '
         'SelectAllMenuItem
         '
-        Me.SelectAllMenuItem.Image = CType(Images.SelectAllImage, System.Drawing.Image)
+        Me.SelectAllMenuItem.Image = Images.SelectAllImage
         Me.SelectAllMenuItem.Name = StringPool.PooledString194()
         Me.SelectAllMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.SelectAllMenuItem.Size = New System.Drawing.Size(164, 22)
@@ -478,7 +478,7 @@ Partial Public Class MainForm
         'HelpMenu
         '
         Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem, Me.MenuSeparator, Me.OptionsMenuItem, Me.AccountMenuItem})
-        Me.HelpMenu.Image = CType(Images.ToolsImage, System.Drawing.Image)
+        Me.HelpMenu.Image = Images.ToolsImage
         Me.HelpMenu.Name = StringPool.PooledString196()
         Me.HelpMenu.Size = New System.Drawing.Size(60, 24)
         Me.HelpMenu.Text = StringPool.PooledString197()
@@ -496,7 +496,7 @@ Partial Public Class MainForm
         '
         'OptionsMenuItem
         '
-        Me.OptionsMenuItem.Image = CType(Images.OptionImage, System.Drawing.Image)
+        Me.OptionsMenuItem.Image = Images.OptionImage
         Me.OptionsMenuItem.Name = StringPool.PooledString200()
         Me.OptionsMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.OptionsMenuItem.Text = StringPool.PooledString201()
@@ -531,7 +531,7 @@ Partial Public Class MainForm
         '
         'StatusLabel
         '
-        Me.StatusLabel.Image = CType(Images.ZoomImage, System.Drawing.Image)
+        Me.StatusLabel.Image = Images.ZoomImage
         Me.StatusLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.StatusLabel.Location = New System.Drawing.Point(17, 38)
         Me.StatusLabel.Name = StringPool.PooledString205()
