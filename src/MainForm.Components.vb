@@ -70,20 +70,12 @@ Partial Public Class MainForm
 
 #End Region
 
-    ''' <summary>
-    ''' When disposing is False the call comes from the finalizer, so other managed objects may
-    ''' already be finalized and are left alone.
-    ''' </summary>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
-            ' _components stays Nothing until something assigns it, so this check avoids a
-            ' NullReferenceException.
             If Not (_components Is Nothing) Then
                 _components.Dispose()
             End If
         End If
-        ' This runs last, after the owned components are released, so the base form tears itself
-        ' down afterwards.
         MyBase.Dispose(disposing)
     End Sub
 

@@ -1,10 +1,6 @@
 Partial Public Class MainForm
   Inherits Form
 
-  ''' <summary>
-  ''' Assigning a WithEvents field moves any Handles-clause handlers onto the new control, so
-  ''' replacing one of these controls keeps its event wiring.
-  ''' </summary>
   Friend WithEvents StatusLabelOne As ToolStripStatusLabel
   Friend WithEvents StatusLabelTwo As ToolStripStatusLabel
   Friend WithEvents StatusLabelThree As ToolStripStatusLabel

@@ -12,29 +12,13 @@ Partial Public Class MainForm
     'define the default global variables
     '------------------------------------
     Public SourceLines() As String
-    ''' <summary>
-    ''' These arrays are Nothing until assigned, so reading Length or looping over them needs a
-    ''' Nothing check first. Being Public, any code holding the form can replace them.
-    ''' </summary>
     Public TargetLines() As String
     Public SourceTokens() As String
     Public TargetTokens() As String
 
-    ''' <summary>
-    ''' This is Nothing until a path is set. String.IsNullOrEmpty covers both the unset and the
-    ''' empty case.
-    ''' </summary>
     Private _filePath As String
     Private _fileName As String
-    ''' <summary>
-    ''' A Boolean field starts as False, so the form is not in append mode until something sets
-    ''' this.
-    ''' </summary>
     Private _isAppendMode As Boolean
-    ''' <summary>
-    ''' A FileStream in a field keeps its file handle, and any lock it took, until it is closed or
-    ''' disposed. Assigning a new stream without closing the old one leaves the old handle open.
-    ''' </summary>
     Private _fileStream As FileStream
 
     Friend WithEvents _modeStatusLabel As ToolStripStatusLabel
@@ -80,9 +64,6 @@ Partial Public Class MainForm
     Friend WithEvents _bottomLayoutPanel As TableLayoutPanel
     Friend WithEvents _buttonLayoutPanel As TableLayoutPanel
     Friend WithEvents _footerLayoutPanel As TableLayoutPanel
-    ''' <summary>
-    ''' This stays Nothing until an array is assigned.
-    ''' </summary>
     Private _buttons() As Button
     Private _components As System.ComponentModel.IContainer
     Friend WithEvents _iconList As ImageList
@@ -96,14 +77,7 @@ Partial Public Class MainForm
     Friend WithEvents _helpProvider As HelpProvider
     Friend WithEvents _fontDialog As FontDialog
 
-    ''' <summary>
-    ''' This stays Nothing until an engine is created, so calls through it before then throw.
-    ''' </summary>
     Private _engine As ConversionEngine
 
-    ''' <summary>
-    ''' With Auto, strings marshal as Unicode on Windows NT-based systems. The call returns False on
-    ''' failure, and hwnd must be a live window handle.
-    ''' </summary>
     Private Declare Auto Function SetWindowText Lib "user32.dll" (ByVal hwnd As IntPtr, ByVal lpString As String) As Boolean
 End Class
